@@ -1,0 +1,13 @@
+using System;
+
+namespace GeSportModel
+{
+    public class ACCESO_MINUSVALIDOS
+    {
+        public decimal CODABONADO { get; set; }
+        public decimal CODINSTALACION { get; set; }
+        public Nullable<System.DateTime> FECALTA { get; set; }
+        public Nullable<System.DateTime> FECBAJA { get; set; }
+        public string MOTIVO { get; set; }
+    }
+}

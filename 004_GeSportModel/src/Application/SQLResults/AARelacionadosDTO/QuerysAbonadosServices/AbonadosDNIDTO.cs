@@ -1,0 +1,7 @@
+namespace GeSportModel.Application.SQLResults.AARelacionadosDTO.QuerysAbonadosServices
+{
+    public class AbonadosDNIDTO
+    {
+        public string DNI { get; set; }
+    }
+}

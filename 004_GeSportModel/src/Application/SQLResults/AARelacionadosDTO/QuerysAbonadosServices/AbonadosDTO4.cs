@@ -1,0 +1,40 @@
+using System;
+
+namespace GeSportModel.Application.SQLResults.AARelacionadosDTO.QuerysAbonadosServices
+{
+    public class AbonadosDTO4
+    {
+        public decimal CODINSTALACION { get; set; }
+        public decimal CODIGO { get; set; }
+        public string NOMBRE { get; set; }
+        public string APELLIDOS { get; set; }
+        public string SEXO { get; set; }
+        public string PUBLICIDAD { get; set; }
+        public string TIPO_DIRECCION_ES { get; set; }
+        public string TIPO_DIRECCION_PT { get; set; }
+        public string DIRECCION { get; set; }
+        public Nullable<decimal> NUMERO { get; set; }
+        public string RESTO_DIRECCION { get; set; }
+        public string DNI { get; set; }
+        public string EMAIL { get; set; }
+        public Nullable<decimal> CODCUOTA { get; set; }
+        public Nullable<decimal> TELEFONO1 { get; set; }
+        public Nullable<decimal> TELEFONO2 { get; set; }
+        public string CODPOSTAL { get; set; }
+        public string MANDATO { get; set; }
+        public string CUENTAIBAN { get; set; }
+        public string CODCONTROLIBAN { get; set; }
+        public Nullable<System.DateTime> FECNACIM { get; set; }
+        public string CLAVEPAIS { get; set; }
+        public string PROFESION { get; set; }
+        public string NUMTARJETA { get; set; }
+        public string CADUCIDADTARJETA { get; set; }
+        public Nullable<System.DateTime> FECALTA { get; set; }
+        public Nullable<System.DateTime> FECBAJA { get; set; }
+        public Nullable<System.DateTime> FECINSERCION { get; set; }
+        public Nullable<System.DateTime> FECULTIMAMODIFICACION { get; set; }
+        public Nullable<decimal> MOTIVO { get; set; }
+        public string MOTIVO_ES { get; set; }
+        public string MOTIVO_PT { get; set; }
+    }
+}

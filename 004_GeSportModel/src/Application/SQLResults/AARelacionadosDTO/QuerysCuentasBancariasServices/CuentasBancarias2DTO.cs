@@ -1,0 +1,17 @@
+using System;
+
+namespace GeSportModel.Application.SQLResults.AARelacionadosDTO.QuerysCuentasBancariasServices
+{
+    public class CuentasBancarias2DTO
+    {
+        public decimal BANCOID { get; set; }
+        public Nullable<decimal> CODBANCO { get; set; }
+        public Nullable<decimal> CODAGENCIA { get; set; }
+        public Nullable<decimal> DC { get; set; }
+        public Nullable<decimal> CUENTA { get; set; }
+        public Nullable<decimal> ENVIADO { get; set; }
+        public Nullable<decimal> CODEMPRESA { get; set; }
+        public string CODCONTROL { get; set; }
+        public string CODPAIS { get; set; }
+    }
+}

@@ -1,0 +1,29 @@
+using System;
+
+namespace GeSportModel.Application.SQLResults.AARelacionadosDTO.QuerysMovtosCursosServices
+{
+    public partial class MovtosCursosDTO2
+    {
+        public decimal CODINSTALACION { get; set; }
+        public string CODCURSO { get; set; }
+        public decimal CODIGO { get; set; }
+        public Nullable<decimal> FORMAPAGO { get; set; }
+        public Nullable<decimal> CODUSUARIO { get; set; }
+        public decimal COBRADO { get; set; }
+        public Nullable<System.DateTime> FECHACOBRO { get; set; }
+        public Nullable<decimal> IMPORTE { get; set; }
+        public string RECIBO { get; set; }
+        public string TICKET { get; set; }
+        public Nullable<int> ENVIADO { get; set; }
+        public Nullable<System.DateTime> FECHAINSCRIP { get; set; }
+        public Nullable<decimal> CODINSTALACIONCURSILLISTA { get; set; }
+        public Nullable<System.DateTime> FECHAAVISOFALTA { get; set; }
+        public decimal CONTADORFALTAS { get; set; }
+        public string TIPO { get; set; }
+        public decimal RENOVACION_AUTOMATICA { get; set; }
+        public string OBSERVACIONES { get; set; }
+
+        public virtual ABONADOS ABONADOS { get; set; }
+        public virtual CURSOS CURSOS { get; set; }
+    }
+}

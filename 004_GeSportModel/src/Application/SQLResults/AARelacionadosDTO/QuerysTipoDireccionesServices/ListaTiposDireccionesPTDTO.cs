@@ -1,0 +1,8 @@
+namespace GeSportModel.Application.SQLResults.AARelacionadosDTO.QuerysTipoDireccionesServices
+{
+    public class ListaTiposDireccionesPTDTO
+    {
+        public decimal TIPO { get; set; }
+        public string PT { get; set; }
+    }
+}

@@ -1,0 +1,9 @@
+using System;
+
+namespace GeSportModel.Application.SQLResults.AARelacionadosDTO.QuerysTraspasoCajaServices
+{
+    public class TraspasoCajaIMPORTEDTO
+    {
+        public Nullable<decimal> TOTAL { get; set; }
+    }
+}

@@ -1,0 +1,7 @@
+namespace GeSportModel.Application.SQLResults.AARelacionadosDTO.QuerysUsuariosServices
+{
+    public class MaxCodUsuarioDTO
+    {
+        public decimal CODUSUARIO { get; set; }
+    }
+}

@@ -1,0 +1,14 @@
+using System;
+using GeSportModel.Application.Models;
+
+namespace GeSportModel.Application.SQLResults
+{
+    public class Acceso_minusvalidosDTO
+    {
+        public decimal CODABONADO { get; set; }
+        public decimal CODINSTALACION { get; set; }
+        public Nullable<System.DateTime> FECALTA { get; set; }
+        public Nullable<System.DateTime> FECBAJA { get; set; }
+        public string MOTIVO { get; set; }
+    }
+}

@@ -1,0 +1,13 @@
+using System;
+using GeSportModel.Application.Models;
+
+namespace GeSportModel.Application.SQLResults
+{
+    public class Acceso_sin_huellaDTO
+    {
+        public decimal CODINSTALACION { get; set; }
+        public decimal CODIGO { get; set; }
+        public Nullable<System.DateTime> FECHA_ALTA { get; set; }
+        public string MOTIVO { get; set; }
+    }
+}

@@ -1,0 +1,11 @@
+using GeSportModel.Application.Models;
+
+namespace GeSportModel.Application.SQLResults
+{
+    public class AgrupesteticaDTO
+    {
+        public decimal CODINSTALACION { get; set; }
+        public decimal CODCONCEPTO { get; set; }
+        public string CODESTETICA { get; set; }
+    }
+}

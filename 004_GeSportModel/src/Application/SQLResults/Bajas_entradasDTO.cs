@@ -1,0 +1,13 @@
+using System;
+using GeSportModel.Application.Models;
+
+namespace GeSportModel.Application.SQLResults
+{
+    public class Bajas_entradasDTO
+    {
+        public decimal CODINSTALACION { get; set; }
+        public decimal CODIGO { get; set; }
+        public Nullable<System.DateTime> FECBAJA { get; set; }
+        public Nullable<System.DateTime> NUEVA { get; set; }
+    }
+}

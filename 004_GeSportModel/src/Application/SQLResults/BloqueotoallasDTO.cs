@@ -1,0 +1,10 @@
+using GeSportModel.Application.Models;
+
+namespace GeSportModel.Application.SQLResults
+{
+    public class BloqueotoallasDTO
+    {
+        public decimal CODINSTALACION { get; set; }
+        public decimal CODCONCEPTO { get; set; }
+    }
+}

@@ -1,0 +1,13 @@
+using System;
+using GeSportModel.Application.Models;
+
+namespace GeSportModel.Application.SQLResults
+{
+    public class CargardevueltosDTO
+    {
+        public decimal CODINSTALACION { get; set; }
+        public decimal CODIGO { get; set; }
+        public System.DateTime FECHA { get; set; }
+        public Nullable<System.DateTime> MODIFICADO { get; set; }
+    }
+}

@@ -1,0 +1,11 @@
+using GeSportModel.Application.Models;
+
+namespace GeSportModel.Application.SQLResults
+{
+    public class Causa_incidenciaDTO
+    {
+        public decimal CODCAUSA { get; set; }
+        public string ES { get; set; }
+        public string PT { get; set; }
+    }
+}

@@ -1,0 +1,10 @@
+using GeSportModel.Application.Models;
+
+namespace GeSportModel.Application.SQLResults
+{
+    public class CentroscosteDTO
+    {
+        public decimal CENTROCOSTE { get; set; }
+        public string NOMBRE { get; set; }
+    }
+}

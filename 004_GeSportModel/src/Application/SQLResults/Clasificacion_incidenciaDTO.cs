@@ -1,0 +1,11 @@
+using GeSportModel.Application.Models;
+
+namespace GeSportModel.Application.SQLResults
+{
+    public class Clasificacion_incidenciaDTO
+    {
+        public decimal CODCLASIFICACION { get; set; }
+        public string ES { get; set; }
+        public string PT { get; set; }
+    }
+}

@@ -1,0 +1,12 @@
+using System;
+using GeSportModel.Application.Models;
+
+namespace GeSportModel.Application.SQLResults
+{
+    public class CodesteticaDTO
+    {
+        public string CODESTETICA1 { get; set; }
+        public string DESCRIPCION { get; set; }
+        public Nullable<decimal> IMPORTE { get; set; }
+    }
+}

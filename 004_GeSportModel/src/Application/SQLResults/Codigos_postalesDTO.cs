@@ -1,0 +1,10 @@
+using GeSportModel.Application.Models;
+
+namespace GeSportModel.Application.SQLResults
+{
+    public class Codigos_postalesDTO
+    {
+        public string CODPOSTAL { get; set; }
+        public string DESCRIPCION { get; set; }
+    }
+}

@@ -1,0 +1,11 @@
+using GeSportModel.Application.Models;
+
+namespace GeSportModel.Application.SQLResults
+{
+    public class Conceptos_sin_limiteDTO
+    {
+        public decimal CODINSTALACION { get; set; }
+        public decimal CODCONCEPTO { get; set; }
+        public decimal CODEMPRESA { get; set; }
+    }
+}

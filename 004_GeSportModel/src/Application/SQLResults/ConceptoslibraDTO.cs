@@ -1,0 +1,13 @@
+using System;
+using GeSportModel.Application.Models;
+
+namespace GeSportModel.Application.SQLResults
+{
+    public class ConceptoslibraDTO
+    {
+        public decimal INSTALACION_ID { get; set; }
+        public decimal EMPRESA_ID { get; set; }
+        public Nullable<decimal> CONCEPTO_ID { get; set; }
+        public decimal CONCEPTO_INST { get; set; }
+    }
+}

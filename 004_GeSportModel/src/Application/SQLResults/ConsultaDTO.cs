@@ -1,0 +1,7 @@
+namespace GeSportModel.Application.SQLResults
+{
+    public class ConsultaDTO
+    {
+        public string SqlQuery { get; set; }
+    }
+}

@@ -1,0 +1,10 @@
+using Generics.Application.DTO;
+
+namespace GeSportModel.Application.SQLResults
+{
+    public class CtasbancoinstalacionDTO 
+    {
+        public decimal CODINSTALACION { get; set; }
+        public decimal BANCOID { get; set; }
+    }
+}

@@ -1,0 +1,11 @@
+using Generics.Application.DTO;
+
+namespace GeSportModel.Application.SQLResults
+{
+    public class Cuotas_equivalentesDTO 
+    {
+        public decimal CUOTA_EQUIV { get; set; }
+
+        public string DESCRIPCION { get; set; }
+    }
+}

@@ -1,0 +1,18 @@
+using Generics.Application.DTO;
+
+namespace GeSportModel.Application.SQLResults
+{
+
+    public class Cursos_cifrasDTO 
+    {
+
+
+        public decimal POSICION { get; set; }
+
+        public string CATEGORIA { get; set; }
+
+        public string DESCRIPCION { get; set; }
+
+        public string VALORES { get; set; }
+    }
+}

@@ -1,0 +1,11 @@
+using Generics.Application.DTO;
+
+namespace GeSportModel.Application.SQLResults
+{
+    public class DeptoslibraDTO
+    {
+        public decimal CONCEPTO_ID { get; set; }
+
+        public string NOMBRE { get; set; }
+    }
+}

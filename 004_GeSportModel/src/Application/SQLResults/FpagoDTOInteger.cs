@@ -1,0 +1,12 @@
+using Generics.Application.DTO;
+
+namespace GeSportModel.Application.SQLResults
+{
+    public class FpagoDTOInteger 
+    {
+
+        public int CODPAGO { get; set; }
+
+        public string NOMBRE { get; set; }
+    }
+}

@@ -1,0 +1,12 @@
+using Generics.Application.DTO;
+
+namespace GeSportModel.Application.SQLResults
+{
+    public class GastosDTO 
+    {
+
+        public decimal CODCONCEPTO { get; set; }
+
+        public string DESCRIPCION { get; set; }
+    }
+}

@@ -1,0 +1,9 @@
+namespace GeSportModel.Application.SQLResults.GestionVentas
+{
+    public  class ListaConceptos {
+        public  int CODCONCEPTO { get; set; }
+        public  string DESCRIPCION { get; set; }
+        public  int CANTIDAD { get; set; }
+        public  decimal PRECIO { get; set; }
+    }
+}

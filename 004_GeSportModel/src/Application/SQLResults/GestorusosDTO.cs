@@ -1,0 +1,15 @@
+using Generics.Application.DTO;
+
+namespace GeSportModel.Application.SQLResults
+{
+    public class GestorusosDTO 
+    {
+
+        public decimal PERFIL { get; set; }
+
+        public decimal ACCESO { get; set; }
+
+    }
+
+
+}

@@ -1,0 +1,15 @@
+using Generics.Application.DTO;
+
+namespace GeSportModel.Application.SQLResults
+{
+    public class GrupousosDTO 
+    {
+
+
+        public decimal GRUPO { get; set; }
+
+        public decimal CODUSUARIO { get; set; }
+    }
+
+
+}

@@ -1,0 +1,14 @@
+using Generics.Application.DTO;
+
+namespace GeSportModel.Application.SQLResults
+{
+    public class Huecos_codigosDTO
+    {
+
+        public decimal CODINSTALACION { get; set; }
+
+        public decimal CODIGO { get; set; }
+    }
+
+
+}

@@ -1,0 +1,9 @@
+using Generics.Application.DTO;
+
+namespace GeSportModel.Application.SQLResults
+{
+    public class Id_segundafaseDTO
+    {
+        public decimal ID { get; set; }
+    }
+}

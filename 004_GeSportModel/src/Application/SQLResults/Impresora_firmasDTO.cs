@@ -1,0 +1,11 @@
+using Generics.Application.DTO;
+
+namespace GeSportModel.Application.SQLResults
+{
+    public class Impresora_firmasDTO 
+    {
+        public decimal CODINSTALACION { get; set; }
+
+        public string IMPRESORA { get; set; }
+    }
+}

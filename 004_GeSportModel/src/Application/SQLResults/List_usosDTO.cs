@@ -1,0 +1,17 @@
+namespace GeSportModel.Application.SQLResults {
+    using System;
+    
+    public class List_usosDTO
+    {
+        public Nullable<decimal> CODSESION { get; set; }
+        public string NOMBRE { get; set; }
+        public System.DateTime FECHA { get; set; }
+        public Nullable<decimal> CODINSTALACION { get; set; }
+        public string ACTNOMBRE { get; set; }
+        public Nullable<decimal> ASISTENCIA { get; set; }
+        public Nullable<decimal> AREA { get; set; }
+        public Nullable<decimal> TIPO { get; set; }
+        public string ALIAS { get; set; }
+        public Nullable<System.DateTime> FECHA2 { get; set; }
+    }
+}

@@ -1,0 +1,14 @@
+namespace GeSportModel.Application.SQLResults {
+    using System;
+    
+    public class LisusosacteliminarDTO
+    {
+        public decimal IDACTIV { get; set; }
+        public decimal CODINSTALACION { get; set; }
+        public decimal CODSESION { get; set; }
+        public string NOMBRE { get; set; }
+        public string MES { get; set; }
+        public Nullable<decimal> TIPO { get; set; }
+        public Nullable<decimal> ASISTENCIA { get; set; }
+    }
+}

@@ -1,0 +1,9 @@
+namespace GeSportModel.Application.SQLResults {
+    public class Motivos_bajasDTO
+    {
+        public decimal MOTIVO { get; set; }
+        public string DESCRIPCION { get; set; }
+        public string DESCRIPCION_PT { get; set; }
+        public string VISIBLE { get; set; }
+    }
+}

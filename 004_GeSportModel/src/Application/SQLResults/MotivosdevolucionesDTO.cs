@@ -1,0 +1,9 @@
+namespace GeSportModel.Application.SQLResults {
+    public class MotivosdevolucionesDTO
+    {
+        public decimal CODDEVOLUCION { get; set; }
+        public string MOTIVODEVOLUCION { get; set; }
+        public decimal MOSTRAR { get; set; }
+        public string CODDEVOLUCIONSEPA { get; set; }
+    }
+}

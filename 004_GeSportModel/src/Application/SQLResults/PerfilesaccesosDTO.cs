@@ -1,0 +1,13 @@
+namespace GeSportModel.Application.SQLResults {
+    using System;
+    
+    public class PerfilesaccesosDTO
+    {
+        public decimal PERFIL { get; set; }
+        public string KEYMENU { get; set; }
+        public string NOMBREMENU { get; set; }
+        public Nullable<decimal> VISIBLE { get; set; }
+        public Nullable<decimal> ULTCONSULTA { get; set; }
+        public string KEYMENU_POR { get; set; }
+    }
+}

@@ -1,0 +1,7 @@
+namespace GeSportModel.Application.SQLResults {
+    public class ProvinciasDTO
+    {
+        public decimal CODPROVINCIA { get; set; }
+        public string PROVINCIA { get; set; }
+    }
+}

@@ -1,0 +1,10 @@
+using Ralbemex.Framework.EntityService;
+
+namespace GeSportModel.Application.SQLResults
+{
+    public class RolesDTO
+    {
+        public decimal COD_ROL { get; set; }
+        public string DESCRIPCION { get; set; }
+    }
+}

@@ -1,0 +1,11 @@
+using Ralbemex.Framework.EntityService;
+
+namespace GeSportModel.Application.SQLResults
+{
+    public class TaquillasDTO
+    {
+        public decimal CODINSTALACION { get; set; }
+        public decimal NUMTAQUILLA { get; set; }
+        public string OBSERVACIONES { get; set; }
+    }
+}

@@ -1,0 +1,15 @@
+using Ralbemex.Framework.EntityService;
+using System;
+
+namespace GeSportModel.Application.SQLResults
+{
+    public class Temp_captura_firmas_subidosDTO
+    {
+        public decimal ID { get; set; }
+        public Nullable<System.DateTime> FECHAIMPRESION { get; set; }
+        public Nullable<decimal> CODIGO { get; set; }
+        public Nullable<System.DateTime> FECHAFIRMA { get; set; }
+        public Nullable<decimal> CODINSTALACION { get; set; }
+        public string TIPO { get; set; }
+    }
+}

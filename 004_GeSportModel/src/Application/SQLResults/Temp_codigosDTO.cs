@@ -1,0 +1,9 @@
+using Ralbemex.Framework.EntityService;
+
+namespace GeSportModel.Application.SQLResults
+{
+    public class Temp_codigosDTO
+    {
+        public decimal CODIGO { get; set; }
+    }
+}

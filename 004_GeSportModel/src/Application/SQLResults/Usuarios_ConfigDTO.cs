@@ -1,0 +1,5 @@
+namespace GeSportModel.Application.SQLResults {
+    internal class Usuarios_ConfigDTO
+    {
+    }
+}

@@ -1,0 +1,6 @@
+namespace GeSportModel.Application.SQLResults {
+    public  class UsuariosperfilesDTO {
+        public  decimal CODUSUARIO { get; set; }
+        public  decimal ACCESO { get; set; }
+    }
+}

@@ -1,0 +1,16 @@
+using System;
+
+namespace GeSportModel.Application.ViewDTOs
+{
+    public class CargosViewDTO
+    {
+        public decimal CODINSTALACION { get; set; }
+        public decimal CODCARGO { get; set; }
+        public string DESCRIPCION { get; set; }
+        public Nullable<decimal> PRECIO { get; set; }
+        public decimal TAQUILLA { get; set; }
+        public Nullable<decimal> TIPOIVA { get; set; }
+        public Nullable<decimal> CODCONCEPTO { get; set; }
+        public decimal PORCENIVA { get; set; }
+    }
+}

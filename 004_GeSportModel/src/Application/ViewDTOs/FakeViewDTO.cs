@@ -1,0 +1,10 @@
+namespace GeSportModel.Application.ViewDTOs
+{
+    public class FakeViewDTO
+    {
+        public FakeViewDTO()
+        {
+        
+        }
+    }
+}

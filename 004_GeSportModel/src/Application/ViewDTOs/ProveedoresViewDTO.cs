@@ -1,0 +1,12 @@
+using System;
+
+namespace GeSportModel.Application.ViewDTOs
+{
+    public class ProveedoresViewDTO
+    {
+        public string NIF { get; set; }
+        public string NOMBRE { get; set; }
+        public Nullable<decimal> ENVIADO { get; set; }
+        public Nullable<decimal> VISIBLE { get; set; }
+    }
+}

@@ -1,0 +1,9 @@
+namespace GeSportModel
+{
+    public class CAUSA_INCIDENCIA
+    {
+        public decimal CODCAUSA { get; set; }
+        public string ES { get; set; }
+        public string PT { get; set; }
+    }
+}

@@ -1,0 +1,8 @@
+namespace GeSportModel
+{
+    public class CENTROSCOSTE
+    {
+        public decimal CENTROCOSTE { get; set; }
+        public string NOMBRE { get; set; }
+    }
+}

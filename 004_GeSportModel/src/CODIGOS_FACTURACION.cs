@@ -1,0 +1,13 @@
+using System;
+
+namespace GeSportModel
+{
+    public  class CODIGOS_FACTURACION
+    {
+        public decimal CODINSTALACION { get; set; }
+        public decimal CODIGO { get; set; }
+        public Nullable<decimal> CODIGO_FACTURACION { get; set; }
+        public string MOTIVO { get; set; }
+        public Nullable<System.DateTime> FECHA_INSERCION { get; set; }
+    }
+}

@@ -1,0 +1,16 @@
+using System;
+
+namespace GeSportModel
+{
+    public class COMUNICACIONES
+    {
+        public decimal ID_COMUNICACION { get; set; }
+        public Nullable<decimal> CODINSTALACION { get; set; }
+        public Nullable<decimal> CODIGO { get; set; }
+        public Nullable<System.DateTime> FECHA { get; set; }
+        public Nullable<decimal> MEDIO { get; set; }
+        public Nullable<decimal> TIPO { get; set; }
+        public string ASUNTO { get; set; }
+        public Nullable<System.DateTime> CONTESTADO { get; set; }
+    }
+}

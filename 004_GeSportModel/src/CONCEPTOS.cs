@@ -1,0 +1,23 @@
+using System;
+
+namespace GeSportModel
+{
+    public  class CONCEPTOS
+    {
+        public decimal CODINSTALACION { get; set; }
+        public decimal CODCONCEPTO { get; set; }
+        public string DESCRIPCION { get; set; }
+        public Nullable<decimal> PRECIO { get; set; }
+        public Nullable<decimal> CODEMPRESA { get; set; }
+        public Nullable<decimal> CODDEPARTAMENTO { get; set; }
+        public Nullable<decimal> TIPOIVA { get; set; }
+        public Nullable<decimal> CENTROCOSTE { get; set; }
+        public Nullable<bool> ENVIADO { get; set; }
+        public Nullable<bool> MATERIAL { get; set; }
+        public Nullable<bool> MODIFICABLE { get; set; }
+        public Nullable<decimal> OCULTO_ { get; set; }
+        public Nullable<decimal> VISIBLE { get; set; }
+        public Nullable<decimal> PROMOCION { get; set; }
+        public Nullable<decimal> MINUTOS { get; set; }
+    }
+}

@@ -1,0 +1,12 @@
+using System;
+
+namespace GeSportModel
+{
+    public class CONCEPTOSLIBRA
+    {
+        public decimal INSTALACION_ID { get; set; }
+        public decimal EMPRESA_ID { get; set; }
+        public Nullable<decimal> CONCEPTO_ID { get; set; }
+        public decimal CONCEPTO_INST { get; set; }
+    }
+}

@@ -1,0 +1,11 @@
+using System;
+
+namespace GeSportModel
+{
+    public class CONCEPTOSRAPIDOSCOMPRA
+    {
+        public decimal CODINSTALACION { get; set; }
+        public decimal CODBOTON { get; set; }
+        public Nullable<decimal> CODCONCEPTO { get; set; }
+    }
+}

@@ -1,0 +1,11 @@
+namespace GeSportModel.ControlAccesos
+{
+    public class ErrorAccesoDTO
+    {
+
+
+        public int ErrorAcceso { get; set; }
+    }
+
+
+}

@@ -1,0 +1,7 @@
+namespace GeSportModel
+{
+    public partial class ID_SEGUNDAFASE
+    {
+        public decimal ID { get; set; }
+    }
+}

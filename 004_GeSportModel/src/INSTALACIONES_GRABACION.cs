@@ -1,0 +1,8 @@
+namespace GeSportModel
+{
+    public partial class INSTALACIONES_GRABACION
+    {
+        public decimal CODINSTALACION { get; set; }
+        public decimal INSTALACIONPERMISO { get; set; }
+    }
+}

@@ -1,0 +1,8 @@
+namespace GeSportModel
+{
+    public partial class LISTADOSMARKETING
+    {
+        public bool CODIGO { get; set; }
+        public string DESCRIPCION { get; set; }
+    }
+}

@@ -1,0 +1,11 @@
+using System;
+
+namespace GeSportModel
+{
+    public class MOTIVOSBLOQUEOS
+    {
+        public decimal ID_BLOQUEO { get; set; }
+        public string DESCRIPCION { get; set; }
+        public Nullable<decimal> VISIBLE { get; set; }
+    }
+}

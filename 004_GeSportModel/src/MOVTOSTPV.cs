@@ -1,0 +1,10 @@
+namespace GeSportModel
+{
+    public class MOVTOSTPV
+    {
+        public decimal CODINSTALACION { get; set; }
+        public decimal CODEMPRESA { get; set; }
+        public string NTICKETMOVCAJA { get; set; }
+        public decimal NTICKETMOVCOMPRA { get; set; }
+    }
+}

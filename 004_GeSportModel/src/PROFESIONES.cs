@@ -1,0 +1,8 @@
+namespace GeSportModel
+{
+    public class PROFESIONES
+    {
+        public decimal CODPROFESION { get; set; }
+        public string DESCRIPCION { get; set; }
+    }
+}

@@ -1,0 +1,15 @@
+using System;
+
+namespace GeSportModel
+{
+    public partial class SUCURSALES
+    {
+        public decimal CODBANCO { get; set; }
+        public decimal CODAGENCIA { get; set; }
+        public Nullable<decimal> CODSUCURSAL { get; set; }
+        public string DIRECCION { get; set; }
+        public string POBLACION { get; set; }
+        public string CPOSTAL { get; set; }
+        public Nullable<decimal> DC { get; set; }
+    }
+}

@@ -1,0 +1,13 @@
+using System;
+
+namespace GeSportModel
+{
+    public partial class TARJETAS
+    {
+        public decimal CODINSTALACION { get; set; }
+        public decimal CODIGO { get; set; }
+        public string TOKEN { get; set; }
+        public System.DateTime FECHACADUCIDAD { get; set; }
+        public decimal CODIGOEMPRESA { get; set; }
+    }
+}

@@ -1,0 +1,16 @@
+namespace GeSportModel
+{
+    using System;
+    
+    public partial class WEB_INSTALACION_CENTRO
+    {
+        public decimal ID { get; set; }
+        public decimal ID_TIPO_INSTALACION { get; set; }
+        public Nullable<decimal> PRECIO_SOCIOS { get; set; }
+        public Nullable<decimal> PRECIO_NO_SOCIOS { get; set; }
+        public Nullable<decimal> PRECIO_ILUMINACION { get; set; }
+        public Nullable<decimal> MAX_RESERVAS_DIARIAS { get; set; }
+        public Nullable<decimal> MINUTOS_USO { get; set; }
+        public decimal CODINSTALACION { get; set; }
+    }
+}

@@ -1,0 +1,26 @@
+namespace GeSportModel
+{
+    using System;
+    
+    public partial class WEB_RESERVA_PISTA
+    {
+        public decimal ID { get; set; }
+        public decimal ID_PISTA_INSTALACION { get; set; }
+        public decimal CODINSTALACION { get; set; }
+        public Nullable<decimal> CODIGO_ABONADO { get; set; }
+        public string NOMBRE { get; set; }
+        public string APELLIDOS { get; set; }
+        public Nullable<decimal> TELEFONO { get; set; }
+        public string DNI { get; set; }
+        public string EMAIL { get; set; }
+        public Nullable<System.DateTime> FECHA_NACIMIENTO { get; set; }
+        public string DIRECCION { get; set; }
+        public string POBLACION { get; set; }
+        public Nullable<decimal> CODPROVINCIA { get; set; }
+        public string SEXO { get; set; }
+        public string ILUMINACION { get; set; }
+        public Nullable<System.DateTime> FECHA_RESERVA { get; set; }
+        public Nullable<System.DateTime> FECHA { get; set; }
+        public Nullable<decimal> CONFIRMADO { get; set; }
+    }
+}
