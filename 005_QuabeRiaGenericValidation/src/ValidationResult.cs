@@ -9,10 +9,14 @@ namespace QuabeRia.GenericValidation
     {
         public ValidationResult()
         {
+            IsValid = true;
             Messages = new List<string>();
         }
 
-        public bool IsValid { get { return Messages.Count == 0; } }
+        /// <summary>
+        /// FALSE si alguna regla evaluada no se cumple (aunque no tenga mensaje).
+        /// </summary>
+        public bool IsValid { get; internal set; }
 
         public List<string> Messages { get; private set; }
     }
