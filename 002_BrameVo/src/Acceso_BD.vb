@@ -304,7 +304,7 @@ Module Acceso_BD
     End Function
     Function ConvertirFechaOracle(ByVal Fecha As Date) As String
 
-        Return "TO_DATE('" & Format(Day(Fecha), "00") & "/" & Format(Month(Fecha), "00") & "/" & Year(Fecha) & "', 'DD/MM/YYYY')"
+        Return "TO_DATE('" & Format(DateAndTime.Day(Fecha), "00") & "/" & Format(Month(Fecha), "00") & "/" & Year(Fecha) & "', 'DD/MM/YYYY')"
 
     End Function
 

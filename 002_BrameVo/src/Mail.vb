@@ -21,7 +21,7 @@ Module Mail
             With smtp
                 .Credentials = New NetworkCredential("Correo remitente", "Contraseña del correo remitente")
                 .Port = 25
-                .Host = "203.0.113.10"
+                .Host = My.Settings.ServidorSMTP
                 .EnableSsl = False
             End With
             smtp.Send(mail)

@@ -6,8 +6,8 @@ Public Module Cifrar
 
     Public Function Encriptar(Input As String) As String
         Dim key() As Byte, IV() As Byte, data() As Byte
-        Dim Base64Key = "<CLAVE_BASE64>"
-        Dim IVkey = "<IV>"
+        Dim Base64Key = "JCiL4mELEwVj89Eb4RJThnYypTxUQLdP"
+        Dim IVkey = "qualityi"
         IV = ASCIIEncoding.ASCII.GetBytes(IVkey)
         key = Convert.FromBase64String(Base64Key)
         data = ASCIIEncoding.UTF8.GetBytes(Input)
@@ -25,8 +25,8 @@ Public Module Cifrar
 
     Public Function Desencriptar(Input As String) As String
         Dim key() As Byte, IV() As Byte, data() As Byte
-        Dim Base64Key = "<CLAVE_BASE64>"
-        Dim IVkey = "<IV>"
+        Dim Base64Key = "JCiL4mELEwVj89Eb4RJThnYypTxUQLdP"
+        Dim IVkey = "qualityi"
         IV = ASCIIEncoding.ASCII.GetBytes(IVkey)
         key = Convert.FromBase64String(Base64Key)
 
