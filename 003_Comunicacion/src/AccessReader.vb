@@ -626,7 +626,7 @@ Public Class AccessReader
     End Sub
 
     Private Sub VerificarQR(ByVal QR As String)
-        Select Case QR.Substring(1, 6)
+        Select Case QR.Substring(0, 6)
             Case "CURSO:"
                 Dim cod_inst As Integer = QR.Substring(6, 3)
                 Dim cod_curso As String = QR.Substring(9, 21)

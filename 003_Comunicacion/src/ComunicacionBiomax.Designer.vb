@@ -491,6 +491,7 @@ Partial Class ComunicacionBiomax
         '
         'Timer_Conexion
         '
+        Me.Timer_Conexion.Enabled = True
         Me.Timer_Conexion.Interval = 1000
         '
         'ComunicacionBiomax

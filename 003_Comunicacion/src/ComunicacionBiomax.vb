@@ -286,9 +286,9 @@ Public Class ComunicacionBiomax
 
                         Lectores(4) = "0"
 
-                    End If
+                        cmdAbrirSalida1.Enabled = False
 
-                    cmdAbrirSalida1.Enabled = False
+                    End If
 
                 End If
 

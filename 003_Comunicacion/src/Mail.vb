@@ -34,7 +34,7 @@ Module Mail
             'Puerto
             smtp.Port = 25
             'Servidor Smtp, consúltalo con tu proveedor de correo
-            smtp.Host = "192.168.100.10"
+            smtp.Host = My.Settings.ServidorSMTP
 
             'Habilita la protecciòn SSL
             smtp.EnableSsl = False

@@ -1,0 +1,9 @@
+Imports System.Reflection
+Imports System.Runtime.InteropServices
+
+<Assembly: AssemblyTitle("Comunicacion")>
+<Assembly: AssemblyProduct("Comunicacion")>
+<Assembly: ComVisible(False)>
+
+<Assembly: AssemblyVersion("1.0.0.0")>
+<Assembly: AssemblyFileVersion("1.0.0.0")>
