@@ -7,7 +7,7 @@ public static class Cifrar
     public static string Encriptar(string Input)
     {
         byte[] vector = Encoding.ASCII.GetBytes("qualityi");
-        byte[] key = Convert.FromBase64String("REPLACE_WITH_BASE64_TRIPLEDES_KEY");
+        byte[] key = Convert.FromBase64String("JCiL4mELEwVj89Eb4RJThnYypTxUQLdP");
         byte[] source = Encoding.UTF8.GetBytes(Input);
         TripleDESCryptoServiceProvider provider = new TripleDESCryptoServiceProvider();
         provider.Key = key;
@@ -17,7 +17,7 @@ public static class Cifrar
     public static string Desencriptar(string Input)
     {
         byte[] vector = Encoding.ASCII.GetBytes("qualityi");
-        byte[] key = Convert.FromBase64String("REPLACE_WITH_BASE64_TRIPLEDES_KEY");
+        byte[] key = Convert.FromBase64String("JCiL4mELEwVj89Eb4RJThnYypTxUQLdP");
         byte[] source = Convert.FromBase64String(Input);
         TripleDESCryptoServiceProvider provider = new TripleDESCryptoServiceProvider();
         provider.Key = key;

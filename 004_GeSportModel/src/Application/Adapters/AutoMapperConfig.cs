@@ -2,8 +2,6 @@ using AutoMapper;
 using GeSportModel.Application.SQLResults;
 using GeSportModel.Application.SQLResults.AARelacionadosDTO;
 using GeSportModel.Application.SQLResults.AARelacionadosDTO.QuerysCuotasServices;
-using GeSportModel.Application.SQLResults.Auxiliar;
-using GeSportModel.Application.SQLResults.Auxiliar.LublinAPI;
 using GeSportModel.Application.SQLResults.Lista;
 
 namespace GeSportModel.Application.Adapters

@@ -2,7 +2,6 @@ using System.Collections.Generic;
 using GeSportModel.Application.Adapters;
 using System.Data.SqlClient;
 using GeSportModel.Application.SQLResults;
-using GeSportModel.Application.Utils;
 using GeSportModel.Application.SQLResults.AARelacionadosDTO;
 using GeSportModel.Application.SQLResults.Lista;
 

@@ -1,6 +1,5 @@
 using System;
 using System.Collections.Generic;
-using GeSportModel.Application.Models;
 
 namespace GeSportModel.Application.SQLResults
 {

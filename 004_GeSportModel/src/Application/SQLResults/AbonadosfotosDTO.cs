@@ -1,5 +1,4 @@
 using System;
-using GeSportModel.Application.Models;
 
 namespace GeSportModel.Application.SQLResults
 {

@@ -1,4 +1,3 @@
-using GeSportModel.Application.Models;
 
 namespace GeSportModel.Application.SQLResults
 {

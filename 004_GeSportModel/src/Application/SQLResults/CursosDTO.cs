@@ -1,4 +1,3 @@
-using Generics.Application.DTO;
 using System;
 using System.Collections.Generic;
 

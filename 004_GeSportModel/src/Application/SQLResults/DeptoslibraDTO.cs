@@ -1,4 +1,3 @@
-using Generics.Application.DTO;
 
 namespace GeSportModel.Application.SQLResults
 {

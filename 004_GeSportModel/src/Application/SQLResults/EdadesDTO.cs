@@ -1,4 +1,3 @@
-using Generics.Application.DTO;
 using System;
 
 namespace GeSportModel.Application.SQLResults

@@ -1,4 +1,3 @@
-using Ralbemex.Framework.EntityService;
 using System;
 
 namespace GeSportModel.Application.SQLResults

@@ -1,4 +1,3 @@
-using Ralbemex.Framework.EntityService;
 
 namespace GeSportModel.Application.SQLResults
 {

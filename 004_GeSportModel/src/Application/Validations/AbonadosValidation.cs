@@ -1,4 +1,5 @@
 using QuabeRia.GenericValidation;
+using Validators = QuabeRia.GenericValidation.Validators;
 
 namespace GeSportModel.Application.Validations
 {

@@ -1,5 +1,6 @@
 using System;
 using QuabeRia.GenericValidation;
+using Validators = QuabeRia.GenericValidation.Validators;
 
 namespace GeSportModel.Application.Validations
 {

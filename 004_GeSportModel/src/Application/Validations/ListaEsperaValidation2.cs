@@ -1,6 +1,7 @@
 using GeSportModel.Application.SQLResults;
 using GeSportModel.Application.SQLResults.AARelacionadosDTO.QuerysListaEsperaServices;
 using QuabeRia.GenericValidation;
+using Validators = QuabeRia.GenericValidation.Validators;
 using QuabeRia.GenericValidation.CustomValidators;
 
 namespace GeSportModel.Application.Validations

@@ -1,5 +1,6 @@
 using GeSportModel.Application.SQLResults;
 using QuabeRia.GenericValidation;
+using Validators = QuabeRia.GenericValidation.Validators;
 using QuabeRia.GenericValidation.CustomValidators;
 using System;
 

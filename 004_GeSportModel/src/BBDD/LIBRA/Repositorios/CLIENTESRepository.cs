@@ -13,7 +13,7 @@ namespace GeSportModel.BBDD.LIBRA.Repositorios
 
         public CLIENTESRepository() 
         {
-            _Context = new Entities();
+            _Context = new LibraEntities();
         }
     }
 }

@@ -15,7 +15,7 @@ namespace GeSportModel.BBDD.LIBRA.Repositorios
 
         public RH_TRABAJADORESRepository() 
         {
-            _Context = new Entities();
+            _Context = new LibraEntities();
         }
     }
 }

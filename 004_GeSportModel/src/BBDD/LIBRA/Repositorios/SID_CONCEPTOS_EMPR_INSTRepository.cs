@@ -13,7 +13,7 @@ namespace GeSportModel.BBDD.LIBRA.Repositorios
 
         public SID_CONCEPTOS_EMPR_INSTRepository() 
         {
-            _Context = new Entities();
+            _Context = new LibraEntities();
         }
     }
 }

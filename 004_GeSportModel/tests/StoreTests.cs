@@ -1,0 +1,83 @@
+using System;
+using System.Collections;
+using System.Data.Entity;
+using System.Linq;
+using GeSportModel.BBDD.LIBRA;
+using GeSportModel.BBDD.LIBRA.Repositorios;
+using GeSportModel.Repositorios;
+using Xunit;
+
+namespace GeSportModel.Tests
+{
+    // Repositorios sobre el almacén Effort cargado de ../data (app.config: Entities y LibraEntities).
+    public class StoreTests
+    {
+        static StoreTests()
+        {
+            using (var db = new Entities()) db.Database.CreateIfNotExists();
+            using (var db = new LibraEntities()) db.Database.CreateIfNotExists();
+        }
+
+        [Fact]
+        public void Insert_commit_and_read_back_through_a_repository()
+        {
+            var repositorio = new ABONADOSRepository();
+            repositorio.Persist_Insert(new ABONADOS { CODINSTALACION = 7, CODIGO = 200, NOMBRE = "MARTA", FECALTA = new DateTime(2026, 1, 15), IMP_DESCUENTO = 12.345m });
+            repositorio.CommitUoW();
+
+            var leido = new ABONADOSRepository().GetAll().Single(a => a.CODINSTALACION == 7 && a.CODIGO == 200);
+            Assert.Equal(new object[] { "MARTA", new DateTime(2026, 1, 15), 12.345m, null }, new object[] { leido.NOMBRE, leido.FECALTA, leido.IMP_DESCUENTO, leido.DNI });
+        }
+
+        [Fact]
+        public void Persist_Remove_deletes_the_row_on_commit()
+        {
+            var repositorio = new ABONADOSRepository();
+            repositorio.Persist_Remove(repositorio.GetAll().Single(a => a.CODINSTALACION == 8 && a.CODIGO == 1));
+            repositorio.CommitUoW();
+            Assert.DoesNotContain(new ABONADOSRepository().GetAll(), a => a.CODINSTALACION == 8 && a.CODIGO == 1);
+        }
+
+        [Fact]
+        public void RollbackUoW_reloads_a_modified_entity_from_the_store()
+        {
+            var repositorio = new ABONADOSRepository();
+            var abonado = repositorio.GetAll().Single(a => a.CODINSTALACION == 7 && a.CODIGO == 2);
+            abonado.NOMBRE = "CAMBIADO";
+            repositorio.RollbackUoW();
+            Assert.Equal("Luis", abonado.NOMBRE);
+        }
+
+        [Fact]
+        public void GetAll_with_include_loads_the_association()
+        {
+            var abonado = new ABONADOSRepository().GetAll("MOVTOSCAJA").Single(a => a.CODINSTALACION == 7 && a.CODIGO == 1);
+            Assert.Equal(new[] { "T0001", "T0002" }, abonado.MOVTOSCAJA.Select(m => m.NUMTICKET).OrderBy(t => t));
+            Assert.All(abonado.MOVTOSCAJA, m => Assert.Same(abonado, m.ABONADOS));
+        }
+
+        [Fact]
+        public void Libra_repository_reads_and_writes_its_own_store()
+        {
+            var repositorio = new CLIENTESRepository();
+            Assert.Equal("Club Deportivo Ribera", repositorio.GetAll().Single(c => c.CODIGO_EMPRESA == "001").NOMBRE);
+            repositorio.Persist_Insert(new CLIENTES { CODIGO_EMPRESA = "002", NOMBRE = "Piscina Norte" });
+            repositorio.CommitUoW();
+            Assert.Equal("Piscina Norte", new CLIENTESRepository().GetAll().Single(c => c.CODIGO_EMPRESA == "002").NOMBRE);
+        }
+
+        [Fact]
+        public void Every_entity_set_of_both_contexts_can_be_queried()
+        {
+            var barridos = 0;
+            foreach (DbContext db in new DbContext[] { new Entities(), new LibraEntities() })
+                using (db)
+                    foreach (var set in db.GetType().GetProperties().Where(p => p.PropertyType.IsGenericType && p.PropertyType.GetGenericTypeDefinition() == typeof(DbSet<>)))
+                    {
+                        foreach (var fila in (IEnumerable)set.GetValue(db)) { }
+                        barridos++;
+                    }
+            Assert.Equal(232 + 3, barridos);
+        }
+    }
+}
