@@ -16,7 +16,7 @@ export MONO_IOMAP=all
 passed=0 failed=0
 for dll in $(find . -path '*/tests/bin/*' -name '*.Tests.dll' | sort); do
   xml=$(mktemp)
-  xvfb-run -a mono "$runner" "$dll" -noshadow -xml "$xml" || true
+  timeout 900 xvfb-run -a mono "$runner" "$dll" -noshadow -xml "$xml" || true
   p=$(grep -o 'passed="[0-9]*"' "$xml" | head -1 | tr -dc 0-9)
   f=$(grep -o 'failed="[0-9]*"' "$xml" | head -1 | tr -dc 0-9)
   e=$(grep -o 'errors="[0-9]*"' "$xml" | head -1 | tr -dc 0-9)
