@@ -8,7 +8,7 @@ command -v xvfb-run >/dev/null || need="$need xvfb xauth"
 [ -e /usr/lib/x86_64-linux-gnu/libsqlite3.so.0 ] || need="$need libsqlite3-0"
 if [ -n "$need" ]; then
   apt-get update -qq
-  DEBIAN_FRONTEND=noninteractive apt-get install -y -qq --no-install-recommends $need >/dev/null
+  DEBIAN_FRONTEND=noninteractive apt-get install -y -qq $need >/dev/null
 fi
 dotnet build GeSport.slnx -nologo -v q
 runner="$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
