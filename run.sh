@@ -13,7 +13,7 @@ case "${1:-}" in
 esac
 x=""; [ -n "${DISPLAY:-}" ] || x="xvfb-run -a"
 mono stubs/GeSportApi/bin/Debug/net48/GeSportApi.exe > /tmp/gesportapi.log 2>&1 & api=$!
-trap 'kill $api 2>/dev/null' EXIT
+trap 'kill $api 2>/dev/null' EXIT; trap exit INT TERM
 until grep -q listo /tmp/gesportapi.log 2>/dev/null; do kill -0 $api 2>/dev/null || { cat /tmp/gesportapi.log; exit 1; }; sleep 0.5; done
 if [ "$1" = 001 ]; then $x mono "$exe"; exit; fi
 mono stubs/lector/bin/Debug/net48/lector.exe 0<&0 & lector=$!
