@@ -66,6 +66,8 @@ namespace GeSportModel.Tests
                     respuesta = "sin json";
                 else if (clave.StartsWith("GET "))
                     respuesta = JsonConvert.SerializeObject(new Socio { ID = int.Parse(ruta[2]), NOMBRE = "SOCIO " + ruta[2] });
+                else if (clave.StartsWith("POST ") && ruta.Length > 2)
+                    respuesta = JsonConvert.SerializeObject(new Socio { NOMBRE = string.Join("/", ruta.Skip(2)) });
                 else if (clave == "PUT ")
                     respuesta = "Se ha actualizado con éxito.";
                 else
@@ -102,6 +104,7 @@ namespace GeSportModel.Tests
             var alta = cliente.Post("api/socios", new Socio { ID = 9, NOMBRE = "ANA" });
             Assert.True(alta.IsValid);
             Assert.Equal("ANA", alta.Objeto.NOMBRE);
+            Assert.Equal("7/alta", cliente.Post2("api/socios", new Socio { ID = 9 }, "7", "alta").Objeto.NOMBRE);
             var cambio = cliente.Put("api/socios", new Socio { ID = 9, NOMBRE = "EVA" });
             Assert.True(cambio.IsValid);
             Assert.Equal("Se ha actualizado con éxito.", cambio.Mensaje);

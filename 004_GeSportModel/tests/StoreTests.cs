@@ -10,6 +10,7 @@ using Xunit;
 namespace GeSportModel.Tests
 {
     // Repositorios sobre el almacén Effort cargado de ../data (app.config: Entities y LibraEntities).
+    // Persist_Insert descarta las altas pendientes del contexto: cada alta se confirma antes de la siguiente.
     public class StoreTests
     {
         static StoreTests()
@@ -57,13 +58,22 @@ namespace GeSportModel.Tests
         }
 
         [Fact]
-        public void Libra_repository_reads_and_writes_its_own_store()
+        public void Two_courses_of_one_installation_and_two_Libra_clients_of_one_company_are_saved_and_read_back()
         {
-            var repositorio = new CLIENTESRepository();
-            Assert.Equal("Club Deportivo Ribera", repositorio.GetAll().Single(c => c.CODIGO_EMPRESA == "001").NOMBRE);
-            repositorio.Persist_Insert(new CLIENTES { CODIGO_EMPRESA = "002", NOMBRE = "Piscina Norte" });
-            repositorio.CommitUoW();
-            Assert.Equal("Piscina Norte", new CLIENTESRepository().GetAll().Single(c => c.CODIGO_EMPRESA == "002").NOMBRE);
+            var cursos = new CURSOSRepository();
+            cursos.Persist_Insert(new CURSOS { CODINSTALACION = 7, CODCURSO = "NAT1", DESCRIPCION = "NATACIÓN 1" });
+            cursos.CommitUoW();
+            cursos.Persist_Insert(new CURSOS { CODINSTALACION = 7, CODCURSO = "NAT2", DESCRIPCION = "NATACIÓN 2" });
+            cursos.CommitUoW();
+            Assert.Equal(new[] { "NATACIÓN 1", "NATACIÓN 2" }, new CURSOSRepository().GetAll().Where(c => c.CODINSTALACION == 7).OrderBy(c => c.CODCURSO).Select(c => c.DESCRIPCION));
+
+            var clientes = new CLIENTESRepository();
+            Assert.Equal("Club Deportivo Ribera", clientes.GetAll().Single(c => c.CODIGO_EMPRESA == "001").NOMBRE);
+            clientes.Persist_Insert(new CLIENTES { CODIGO_EMPRESA = "002", CODIGO_RAPIDO = "C0001", NOMBRE = "Piscina Norte" });
+            clientes.CommitUoW();
+            clientes.Persist_Insert(new CLIENTES { CODIGO_EMPRESA = "002", CODIGO_RAPIDO = "C0002", NOMBRE = "Piscina Sur" });
+            clientes.CommitUoW();
+            Assert.Equal(new[] { "Piscina Norte", "Piscina Sur" }, new CLIENTESRepository().GetAll().Where(c => c.CODIGO_EMPRESA == "002").OrderBy(c => c.CODIGO_RAPIDO).Select(c => c.NOMBRE));
         }
 
         [Fact]

@@ -699,14 +699,14 @@ namespace GeSportModel.Application.Adapters
             Entity.DESCRIPCION = DTO.DESCRIPCION;
             Entity.IMPORTE = DTO.IMPORTE;
             Entity.IMPORTE_REMESA = DTO.IMPORTE_REMESA;
-            Entity.HORAINICIO1 = DTO.HORAINICIO1;
-            Entity.HORAFIN1 = DTO.HORAFIN1;
-            Entity.HORAINICIO2 = DTO.HORAINICIO2;
-            Entity.HORAFIN2 = DTO.HORAFIN2;
-            Entity.HORAINICIO3 = DTO.HORAINICIO3;
-            Entity.HORAFIN3 = DTO.HORAFIN3;
-            Entity.HORAINICIO4 = DTO.HORAINICIO4;
-            Entity.HORAFIN4 = DTO.HORAFIN4;
+            Entity.HORAINICIO1 = Entity.HORAINICIO1;
+            Entity.HORAFIN1 = Entity.HORAFIN1;
+            Entity.HORAINICIO2 = Entity.HORAINICIO2;
+            Entity.HORAFIN2 = Entity.HORAFIN2;
+            Entity.HORAINICIO3 = Entity.HORAINICIO3;
+            Entity.HORAFIN3 = Entity.HORAFIN3;
+            Entity.HORAINICIO4 = Entity.HORAINICIO4;
+            Entity.HORAFIN4 = Entity.HORAFIN4;
         }
 
 

@@ -67,7 +67,7 @@ namespace GeSportModel.Application.Adapters
 
         public Response Post2(string url, TDTO Objeto, string param1="", string param2 = "")
         {
-            return PostAsync(FormatUrl(url), Objeto);
+            return PostAsync(FormatUrl(url, param1, param2), Objeto);
         }
 
         public Response PostList(string url, List<TDTO> ObjetoList)

@@ -101,6 +101,20 @@ namespace GeSportModel.Application.Adapters
 
         public static void Set(Lista_IncidenciasViewDTO rdto, ref LISTA_INCIDENCIAS rdb)
         {
+            rdb.CODINSTALACION = rdto.CODINSTALACION;
+            rdb.FECHA_INCIDENCIA = rdto.FECHA_INCIDENCIA;
+            rdb.FECHA_INSERSION = rdto.FECHA_INSERSION;
+            rdb.USUARIO_CREADOR = rdto.USUARIO_CREADOR;
+            rdb.CODTIPO = rdto.CODTIPO;
+            rdb.CODCLASIFICACION = rdto.CODCLASIFICACION;
+            rdb.CODCAUSA = rdto.CODCAUSA;
+            rdb.CODLESION = rdto.CODLESION;
+            rdb.CODLUGAR = rdto.CODLUGAR;
+            rdb.DESCRIPCION = rdto.DESCRIPCION;
+            rdb.OBSERVACIONES = rdto.OBSERVACIONES;
+            rdb.USUARIO_ULTIMA_MODIFICACION = rdto.USUARIO_ULTIMA_MODIFICACION;
+            rdb.FECHA_MODIFICACION = rdto.FECHA_MODIFICACION;
+            rdb.URL = rdto.URL;
         }        
     }
 }

@@ -10,7 +10,12 @@ namespace GeSportModel.Application.Adapters
             if (register == null)
                 return null;
 
-            return new Lugar_IncidenciaViewDTO();
+            return new Lugar_IncidenciaViewDTO
+            {
+                CODLUGAR = register.CODLUGAR,
+                ES = register.ES,
+                PT = register.PT,
+            };
         }
 
         public static List<Lugar_IncidenciaViewDTO> Get(IEnumerable<LUGAR_INCIDENCIA> registerList)
@@ -28,6 +33,9 @@ namespace GeSportModel.Application.Adapters
 
         public static void Set(Lugar_IncidenciaViewDTO rdto, ref LUGAR_INCIDENCIA rdb)
         {
+            rdb.CODLUGAR = rdto.CODLUGAR;
+            rdb.ES = rdto.ES;
+            rdb.PT = rdto.PT;
         }        
     }
 }
