@@ -5,7 +5,7 @@ cd "$(dirname "$0")"
 need=""
 command -v mono >/dev/null || need="$need mono-complete"
 command -v xvfb-run >/dev/null || need="$need xvfb xauth"
-[ -e /usr/lib/x86_64-linux-gnu/libsqlite3.so.0 ] || need="$need libsqlite3-0"
+/sbin/ldconfig -p | grep -q 'libsqlite3\.so\.0' || need="$need libsqlite3-0"
 if [ -n "$need" ]; then
   apt-get update -qq
   DEBIAN_FRONTEND=noninteractive apt-get install -y -qq $need >/dev/null

@@ -114,11 +114,17 @@ Public Class Trabajos
     Public Sub ApiCaida_AbreIgualYTimer1ReintentaHastaQueVuelve()
         Dim f As Comunicacion = Arrancar()
         Try
+            Dim pixel = Function()
+                            Dim c = CType(f.indicadorConexion.Image, System.Drawing.Bitmap).GetPixel(5, 5)
+                            Return If(c.A = 0, 0, c.ToArgb())   ' a transparent pixel shows nothing, whatever its colour
+                        End Function
+            Dim alInicio = pixel()
             BrameVo.My.Settings.Item("urlAPI") = "http://127.0.0.1:1/"
             Dim desde As Integer = S.Salida().Count
             Assert.Contains("|BIENVENIDO|", Tarjeta(f, Comunicacion.Simbolo_Entrada & Datos.DeBaja))
             Assert.True(Servidores.Esperar(Function() Lineas(desde, "RELAY").Count = 4))
             Assert.Equal(0, Comunicacion.EstadoConexion)
+            Assert.NotEqual(alInicio, pixel())
             Assert.True(f.Timer1.Enabled)
             f.Timer1.Interval = 300
             Servidores.Esperar(Function() False, 1)

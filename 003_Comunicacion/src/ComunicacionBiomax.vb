@@ -722,6 +722,13 @@ Public Class ComunicacionBiomax
 
     End Sub
 
+    Private Sub cmdSalir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSalir.Click
+        ' Se sale de la aplicacion. El cierre (depurado) se realiza en el siguiente evento
+        ' (ComunicacionBiomax_FormClosing).
+        Me.Close()
+
+    End Sub
+
     Private Sub Cmd_prueba_Click(sender As Object, e As EventArgs) Handles cmd_prueba.Click
         Entrada1.Biomax2_OnTrack("5099000000000001")
 

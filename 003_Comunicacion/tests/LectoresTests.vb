@@ -55,6 +55,12 @@ Public Class LectoresTests
                  Assert.False(E.Control("cmdAbrirEntrada2").Enabled)
                  Assert.True(E.Control("cmdAbrirSalida1").Enabled)
                  Assert.Equal("1.0.0.0", E.Control("txt_version").Text)
+                 ' the connected entry's indicator and the unserved accessible exit's (127.0.0.4) differ
+                 Dim pixel = Function(n As String)
+                                 Dim c = CType(CType(E.Control(n), PictureBox).Image, System.Drawing.Bitmap).GetPixel(5, 5)
+                                 Return If(c.A = 0, 0, c.ToArgb())   ' a transparent pixel shows nothing, whatever its colour
+                             End Function
+                 Assert.NotEqual(pixel("conexionElectronica1"), pixel("conexionElectronica10"))
                  Return 0
              End Function)
     End Sub
@@ -163,9 +169,11 @@ Public Class LectoresTests
 
     <Fact>
     Public Sub B1_TemporizadorPruebaElEnlace()
-        Dim m = E.Lineas()
-        For Each ip In {Ent, Sal, Minus}
-            Assert.True(E.Esperar(m, ip & " TESTNODELINK", 3000), ip)
+        ' lector answers each TESTNODELINK with LINK (AnsTestNodeLink) and does not print it
+        For Each nombre In {"Entrada1", "Salida1", "EntradaMinusvalidos"}
+            Dim enlace As New ManualResetEvent(False)
+            AddHandler E.Lector(nombre).BioMax2.AnsTestNodeLink, Sub() enlace.Set()
+            Assert.True(enlace.WaitOne(3000), nombre)
         Next
     End Sub
 
@@ -234,9 +242,10 @@ Public Class LectoresTests
             SinRele(Leer(Ent, d, "LECTURA INCORRECTA"), Ent)
         Next
         Assert.Contains(Ent & " RELAY 0 1", E.Desde(Leer(Ent, "FP FIM15 00000000;00000001", "BIENVENIDO")))
-        ' 107 has no fingerprint recorded: the answer never matches
-        Leer(Ent, "TRACK 0001000107", "COLOQUE DEDO")
-        SinRele(Leer(Ent, "FP FIM16 00000000;00000000" & Plantilla(2), "LECTURA INCORRECTA"), Ent)
+        ' 107 has no fingerprint recorded: the grid says so and no finger is asked for
+        Dim m = E.Enviar(Ent, "TRACK 0001000107")
+        Assert.True(E.EsperarFila("107|HUELLA SIN GRABAR|1|7"))
+        Assert.DoesNotContain(E.Desde(m), Function(l) l.StartsWith(Ent & " FP"))
         ' 109 has simulated access: any answer opens
         Leer(Ent, "TRACK 0001000109", "COLOQUE DEDO")
         Assert.Contains(Ent & " RELAY 0 1", E.Desde(Leer(Ent, "FP FIM16 00000000;00000000" & Plantilla(1), "BIENVENIDO")))
@@ -257,15 +266,14 @@ Public Class LectoresTests
     End Sub
 
     <Fact>
-    Public Sub Z_CerrarLaVentanaCierraLosLectores()
-        E.Ui(Function()
-                 Inicio.Formulario.Close()
-                 Return 0
-             End Function)
+    Public Sub Z_SalirCierraLaVentanaYLosLectores()
+        Dim enlaces = 0
+        AddHandler E.Lector("EntradaMinusvalidos").BioMax2.AnsTestNodeLink, Sub() Interlocked.Increment(enlaces)
+        E.Clic("cmdSalir")
         Assert.Null(E.Lector("EntradaMinusvalidos"))
         Thread.Sleep(1500)
-        Dim m = E.Lineas()
+        Dim antes = Volatile.Read(enlaces)
         Thread.Sleep(2000)
-        Assert.DoesNotContain(E.Desde(m), Function(l) l.Contains("TESTNODELINK"))
+        Assert.Equal(antes, Volatile.Read(enlaces))
     End Sub
 End Class

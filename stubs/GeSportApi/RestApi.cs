@@ -201,7 +201,7 @@ namespace GeSportApi
         static GrabacionHuellaDTO Huellas(long inst, long code)
         {
             var rows = Db.Rows("SELECT CODINSTALACION, CODIGO, PLANTILLA1, PLANTILLA2 FROM HUELLAS WHERE CODINSTALACION = @i AND CODIGO = @c", "@i", inst, "@c", code);
-            if (rows.Count == 0) return new GrabacionHuellaDTO { CODINSTALACION = inst, CODIGO = 0 };
+            if (rows.Count == 0) return null;
             return new GrabacionHuellaDTO
             {
                 CODINSTALACION = Convert.ToInt64(rows[0][0]),

@@ -1,8 +1,8 @@
 // Stand-in for the readers themselves: the BioMax2 turnstile controllers that the programs reach through
 // KNet.BioNet (line protocol: see stubs/KNet/BioNet.cs). A console TCP server on port 1001 of each reader
 // address given as argument (default 127.0.0.1 ... 127.0.0.10).
-//   - each line a program sends is printed on standard output as "<ip> <line>";
-//   - a program's TESTNODELINK is answered with LINK at once;
+//   - each line a program sends is printed on standard output as "<ip> <line>", but for TESTNODELINK:
+//     a program's link test is answered with LINK at once and not printed;
 //   - each line read from standard input, "<ip> <COMMAND ...>", goes to the program connected on that ip
 //     (the latest connection): TRACK <track>, KEY <key>, FP <ins> <data>, UART <n> <ins> <data>, LINK,
 //     CLOSE (also ends that connection), ERROR <n> <text>, TIMEOUT.
@@ -92,7 +92,7 @@ namespace Lector
             }
         }
 
-        // Prints what one program sends and answers its link tests.
+        // Prints what one program sends, but its link tests, which it answers.
         private static void Serve(string ip, Connection connection, StreamReader reader)
         {
             try
@@ -100,8 +100,8 @@ namespace Lector
                 string line;
                 while ((line = reader.ReadLine()) != null)
                 {
-                    Print(ip + " " + line);
                     if (line.Trim() == "TESTNODELINK") Send(connection, "LINK");
+                    else Print(ip + " " + line);
                     if (line.Trim() == "CLOSE") break;
                 }
             }
