@@ -257,7 +257,7 @@ namespace GeSportModel.Application.Adapters
 
             StringContent postData = new StringContent(JsonConvert.SerializeObject(ObjetoList), Encoding.UTF8, "application/json");
 
-            HttpResponseMessage response = client.PostAsync(url, postData).Result;
+            HttpResponseMessage response = client.PutAsync(url, postData).Result;
 
             result.Mensaje = response.Content.ReadAsStringAsync().Result;
 
