@@ -31,6 +31,8 @@ namespace GeSportModel.BBDD.LIBRA
         public void RollbackUoW()
         {
             this.ChangeTracker.Entries().Where(x => x.State.Equals(EntityState.Modified)).ToList().ForEach(each => each.Reload());
+            this.ChangeTracker.Entries().Where(x => x.State.Equals(EntityState.Added)).ToList().ForEach(each => each.State = EntityState.Detached);
+            this.ChangeTracker.Entries().Where(x => x.State.Equals(EntityState.Deleted)).ToList().ForEach(each => each.State = EntityState.Unchanged);
         }        
 
         public virtual DbSet<CLIENTES> CLIENTES { get; set; }
