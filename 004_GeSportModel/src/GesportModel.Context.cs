@@ -29,6 +29,8 @@ namespace GeSportModel
     
         public void RollbackUoW()
         {
+            ChangeTracker.Entries().Where(x=> x.State.Equals(EntityState.Added)).ToList().ForEach(Entity => Entity.State = EntityState.Detached);
+            ChangeTracker.Entries().Where(x=> x.State.Equals(EntityState.Deleted)).ToList().ForEach(Entity => { Entity.State = EntityState.Unchanged; Entity.Reload(); });
             ChangeTracker.Entries().Where(x=> x.State.Equals(EntityState.Modified)).ToList().ForEach(Entity => Entity.Reload());
         }	
         public virtual DbSet<ABONADOS> ABONADOS { get; set; }
