@@ -36,7 +36,7 @@ namespace GeSportModel.Repositorios
 
             IEnumerable<object> refreshableObjects = (from entry in context.ObjectStateManager.GetObjectStateEntries(System.Data.Entity.EntityState.Modified)
                 where entry.EntityKey != null select entry.Entity);
-            context.Refresh(RefreshMode.StoreWins, refreshableObjects);
+            context.Refresh(RefreshMode.ClientWins, refreshableObjects);
 
             return ((IObjectContextAdapter)context).ObjectContext;
         }
