@@ -11,7 +11,7 @@ namespace QuabeRia.GenericValidation.CustomValidators
             IBAN = IBAN == null ? null : IBAN.ToUpper();
             if (String.IsNullOrEmpty(IBAN))
                 return false;
-            else if (Regex.IsMatch(IBAN, "^[A-Z0-9]"))
+            else if (Regex.IsMatch(IBAN, "^[A-Z0-9 ]+$"))
             {
                 IBAN = IBAN.Replace(" ", String.Empty);
                 if (IBAN.Length < 4)
