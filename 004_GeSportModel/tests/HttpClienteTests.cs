@@ -64,6 +64,8 @@ namespace GeSportModel.Tests
                     respuesta = JsonConvert.SerializeObject(Enumerable.Range(int.Parse(ruta[3]), int.Parse(ruta[4]) - int.Parse(ruta[3]) + 1).Select(i => new Socio { ID = i, NOMBRE = "SOCIO " + i }));
                 else if (clave == "GET roto")
                     respuesta = "sin json";
+                else if (clave == "POST lista")
+                    c.Response.StatusCode = 405;
                 else if (clave.StartsWith("GET "))
                     respuesta = JsonConvert.SerializeObject(new Socio { ID = int.Parse(ruta[2]), NOMBRE = "SOCIO " + ruta[2] });
                 else if (clave.StartsWith("POST ") && ruta.Length > 2)
@@ -131,6 +133,8 @@ namespace GeSportModel.Tests
             Assert.Equal("LUIS", cliente.Post("api/socios", new { ID = 3, NOMBRE = "LUIS" }).Objeto.NOMBRE);
             cliente.Initializer(api.Url);
             Assert.Equal(3, cliente.Delete("api/socios", new { ID = 3 }).Objeto.ID);
+            cliente.Initializer(api.Url);
+            Assert.Equal("EVA", cliente.PutList("api/socios/lista", new List<object> { new { ID = 4, NOMBRE = "EVA" } }).ObjetoList.Single().NOMBRE);
             cliente.Initializer(api.Url);
             var fallo = cliente.Get("api/cuotas", "1");
             Assert.False(fallo.IsValid);

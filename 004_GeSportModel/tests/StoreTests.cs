@@ -31,22 +31,38 @@ namespace GeSportModel.Tests
         }
 
         [Fact]
-        public void Persist_Remove_deletes_the_row_on_commit()
+        public void An_edit_a_removal_and_an_insert_are_committed_together()
         {
             var repositorio = new ABONADOSRepository();
+            repositorio.GetAll().Single(a => a.CODINSTALACION == 7 && a.CODIGO == 1).APELLIDOS = "García Pérez";
             repositorio.Persist_Remove(repositorio.GetAll().Single(a => a.CODINSTALACION == 8 && a.CODIGO == 1));
+            repositorio.Persist_Insert(new ABONADOS { CODINSTALACION = 8, CODIGO = 2, NOMBRE = "JUAN" });
             repositorio.CommitUoW();
-            Assert.DoesNotContain(new ABONADOSRepository().GetAll(), a => a.CODINSTALACION == 8 && a.CODIGO == 1);
+            var abonados = new ABONADOSRepository().GetAll().ToList();
+            Assert.DoesNotContain(abonados, a => a.CODINSTALACION == 8 && a.CODIGO == 1);
+            Assert.Contains(abonados, a => a.CODINSTALACION == 8 && a.CODIGO == 2);
+            Assert.Equal("García Pérez", abonados.Single(a => a.CODINSTALACION == 7 && a.CODIGO == 1).APELLIDOS);
         }
 
         [Fact]
-        public void RollbackUoW_reloads_a_modified_entity_from_the_store()
+        public void RollbackUoW_undoes_changes_inserts_and_removals()
         {
             var repositorio = new ABONADOSRepository();
             var abonado = repositorio.GetAll().Single(a => a.CODINSTALACION == 7 && a.CODIGO == 2);
             abonado.NOMBRE = "CAMBIADO";
+            repositorio.Persist_Remove(repositorio.GetAll().Single(a => a.CODINSTALACION == 7 && a.CODIGO == 1));
+            repositorio.Persist_Insert(new ABONADOS { CODINSTALACION = 7, CODIGO = 300, NOMBRE = "DESHECHO" });
             repositorio.RollbackUoW();
+            repositorio.CommitUoW();
             Assert.Equal("Luis", abonado.NOMBRE);
+            Assert.Equal(new[] { 1m, 2m }, new ABONADOSRepository().GetAll().Where(a => a.CODINSTALACION == 7 && a.CODIGO < 100 || a.CODIGO == 300).Select(a => a.CODIGO).OrderBy(c => c));
+
+            var clientes = new CLIENTESRepository();
+            clientes.Persist_Insert(new CLIENTES { CODIGO_EMPRESA = "003", CODIGO_RAPIDO = "C0001", NOMBRE = "DESHECHO" });
+            clientes.Persist_Remove(clientes.GetAll().Single(c => c.CODIGO_EMPRESA == "001"));
+            clientes.RollbackUoW();
+            clientes.CommitUoW();
+            Assert.Equal(new[] { "001" }, new CLIENTESRepository().GetAll().Where(c => c.CODIGO_EMPRESA != "002").Select(c => c.CODIGO_EMPRESA));
         }
 
         [Fact]

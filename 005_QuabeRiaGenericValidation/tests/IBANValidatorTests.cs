@@ -11,6 +11,7 @@ namespace QuabeRia.GenericValidation.Tests
             Assert.True(IBANValidator.ValidarIBAN("ES91 2100 0418 4502 0005 1332"));
             Assert.False(IBANValidator.ValidarIBAN("ES92 2100 0418 4502 0005 1332"));
             Assert.False(IBANValidator.ValidarIBAN("ES9"));
+            Assert.False(IBANValidator.ValidarIBAN("ES91-2100-0418-4502-0005-1332"));
             Assert.False(IBANValidator.ValidarIBAN(null));
         }
     }
