@@ -38,19 +38,17 @@ Public Class Inicio
     End Sub
 
     Private Sub IniciarConexionHamster()
-        Dim nRet As Short = &HFF
+        Dim DeviceID As Short = NBioAPI.Type.DEVICE_ID.AUTO
 
         m_NBioAPI = New NBioAPI()
         m_Export = New NBioAPI.Export(m_NBioAPI)
         m_OpenedDeviceID = 0
 
-        nRet = &HFF
-
         m_NBioAPI.CloseDevice(m_OpenedDeviceID)
-        Dim res = m_NBioAPI.OpenDevice(nRet)
+        Dim res = m_NBioAPI.OpenDevice(DeviceID)
 
         If CInt(res.ToString()) = NBioAPI.Error.NONE Then
-            m_OpenedDeviceID = nRet
+            m_OpenedDeviceID = DeviceID
             cmd_Grabar.Enabled = True
             labStatus.Text = "Device Open Success! - "
             labStatus.Text += "Auto Detect Device"
@@ -64,7 +62,6 @@ Public Class Inicio
         Dim PayLoad As New NBioAPI.Type.FIR_PAYLOAD
         Dim res As UInteger
         Dim ED As NBioAPI.Export.EXPORT_DATA = Nothing
-        Dim Dedo As Integer
 
 
         res = m_NBioAPI.Enroll(m_hNewFIR, m_hNewFIR, PayLoad)
@@ -80,7 +77,6 @@ Public Class Inicio
             res = m_Export.NBioBSPToFDx(m_biFIR, ED, NBioAPI.Type.MINCONV_DATA_TYPE.MINCONV_TYPE_FIM10_HV)
 
             If ED.FingerNum > 0 Then
-                Dedo = CStr(ED.FingerData(0).FingerID)
                 vMinutiae1 = ED.FingerData(0).Template(0).Data
                 vMinutiae2 = ED.FingerData(0).Template(1).Data
             End If
@@ -163,7 +159,7 @@ Public Class Inicio
 
     Private Sub prueba2()
         Dim GrabacionDTO As New GeSportModel.ControlAccesos.GrabacionHuellaDTO
-        Dim resp As New GeSportModel.Application.Adapters.HttpCliente(Of GeSportModel.ControlAccesos.GrabacionHuellaDTO).Response
+        Dim resp As GeSportModel.Application.Adapters.HttpCliente(Of GeSportModel.ControlAccesos.GrabacionHuellaDTO).Response
         Dim clienteHttp As New GeSportModel.Application.Adapters.HttpCliente(Of GeSportModel.ControlAccesos.GrabacionHuellaDTO)
 
         clienteHttp.Initializer("https://servidor.example:8094/")
@@ -196,7 +192,7 @@ Public Class Inicio
     End Sub
 
     Private Sub Inicio_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
-        m_NBioAPI.CloseDevice(&HFF)
+        m_NBioAPI.CloseDevice(NBioAPI.Type.DEVICE_ID.AUTO)
     End Sub
 
 End Class

@@ -54,7 +54,6 @@ Module kimaldiLib
             ' empty input gives "00".
             iRet = (iRet + Asc(Mid(sTrama, i, 1))) Mod 256
         Next i
-        iRet = (iRet)
         Return (Right("00" & Hex(iRet), 2))
     End Function
 
