@@ -20,7 +20,6 @@ namespace QuabeRia.GenericValidation.CustomValidators
                 int Asc = 0;
                 int TamanoValorIBAN = Banco.Length;
                 string Valor = "";
-                string Numero;
 
                 for (int x = 0; x < TamanoValorIBAN; x++)
                 {
@@ -30,12 +29,11 @@ namespace QuabeRia.GenericValidation.CustomValidators
                         Asc = int.Parse(Banco[x].ToString());
                     Valor = Valor + Asc;
                 }
-                Numero = Valor;
-                int Modulo = int.Parse(Numero.Substring(0, 1));
-                int TamanoNumero = Numero.Length;
+                int Modulo = int.Parse(Valor.Substring(0, 1));
+                int TamanoNumero = Valor.Length;
                 for (int x = 1; x < TamanoNumero; x++)
                 {
-                    int Concatenar = int.Parse(Numero.Substring(x, 1));
+                    int Concatenar = int.Parse(Valor.Substring(x, 1));
                     Modulo = Modulo * 10;
                     Modulo = Modulo + Concatenar;
                     Modulo = Modulo % 97;
