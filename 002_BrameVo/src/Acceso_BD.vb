@@ -17,12 +17,11 @@ Module Acceso_BD
     Public Function devolverEmail(Instalacion As Integer) As String
 
         Dim respuesta = ""
-        Dim Email = ""
         Try
             Using client As HttpClient = New HttpClient()
 
                 client.BaseAddress = New Uri(My.Settings.urlAPI)
-                client.DefaultRequestHeaders.UserAgent.ParseAdd((Cifrar.Encriptar(My.Settings.PassWS.ToString)).Replace("=", ""))
+                client.DefaultRequestHeaders.UserAgent.ParseAdd((Cifrar.Encriptar(My.Settings.PassWS)).Replace("=", ""))
                 client.DefaultRequestHeaders.Accept.Add(New Headers.MediaTypeWithQualityHeaderValue("application/json"))
 
                 Dim response = client.GetAsync(String.Format("api/ControlAccesos/devolverEmail24/{0}", My.Settings.CodInstalacion)).Result 'lanzamos una llamda a la API REST para consultar la lista
@@ -30,8 +29,7 @@ Module Acceso_BD
                 If (response.IsSuccessStatusCode) Then
                     respuesta = response.Content.ReadAsAsync(Of String)().Result
 
-                    Email = respuesta
-                    Return Email
+                    Return respuesta
                 Else
                     devolverEmail = My.Settings.ipLector
                     Mail.EnvioMail("controlaccesos@empresa.example", "Instalacion: " & My.Settings.CodInstalacion & "Error: " & String.Format("api/ControlAccesos/ObtenerIpLector/{0}", My.Settings.CodInstalacion), response.StatusCode & " : Message - " & response.ReasonPhrase & " Servidor: " & My.Settings.urlAPI)
@@ -50,12 +48,11 @@ Module Acceso_BD
     Public Function ObtenerIpBD() As String
 
         Dim respuesta = ""
-        Dim NumeroIp = ""
         Try
             Using client As HttpClient = New HttpClient()
 
                 client.BaseAddress = New Uri(My.Settings.urlAPI)
-                client.DefaultRequestHeaders.UserAgent.ParseAdd((Cifrar.Encriptar(My.Settings.PassWS.ToString)).Replace("=", ""))
+                client.DefaultRequestHeaders.UserAgent.ParseAdd((Cifrar.Encriptar(My.Settings.PassWS)).Replace("=", ""))
                 client.DefaultRequestHeaders.Accept.Add(New Headers.MediaTypeWithQualityHeaderValue("application/json"))
 
                 Dim response = client.GetAsync(String.Format("api/ControlAccesos/ObtenerIpLector/{0}", My.Settings.CodInstalacion)).Result 'lanzamos una llamda a la API REST para consultar la lista
@@ -63,8 +60,7 @@ Module Acceso_BD
                 If (response.IsSuccessStatusCode) Then
                     respuesta = response.Content.ReadAsAsync(Of String)().Result
 
-                    NumeroIp = respuesta
-                    Return NumeroIp
+                    Return respuesta
                 Else
                     ObtenerIpBD = My.Settings.ipLector
                     Mail.EnvioMail("controlaccesos@empresa.example", "Instalacion: " & My.Settings.CodInstalacion & "Error: " & String.Format("api/ControlAccesos/ObtenerIpLector/{0}", My.Settings.CodInstalacion), response.StatusCode & " : Message - " & response.ReasonPhrase & " Servidor: " & My.Settings.urlAPI)
@@ -86,7 +82,7 @@ Module Acceso_BD
             Using client As HttpClient = New HttpClient()
 
                 client.BaseAddress = New Uri(My.Settings.urlAPI)
-                client.DefaultRequestHeaders.UserAgent.ParseAdd((Cifrar.Encriptar(My.Settings.PassWS.ToString)).Replace("=", ""))
+                client.DefaultRequestHeaders.UserAgent.ParseAdd((Cifrar.Encriptar(My.Settings.PassWS)).Replace("=", ""))
                 client.DefaultRequestHeaders.Accept.Add(New Headers.MediaTypeWithQualityHeaderValue("application/json"))
 
                 Dim response = client.GetAsync(String.Format("api/ControlAccesos/ObtenerSimbolos/{0}", My.Settings.CodInstalacion)).Result 'lanzamos una llamda a la API REST para consultar la lista
@@ -138,7 +134,7 @@ Module Acceso_BD
             Using client As HttpClient = New HttpClient()
 
                 client.BaseAddress = New Uri(My.Settings.urlAPI)
-                client.DefaultRequestHeaders.UserAgent.ParseAdd((Cifrar.Encriptar(My.Settings.PassWS.ToString)).Replace("=", ""))
+                client.DefaultRequestHeaders.UserAgent.ParseAdd((Cifrar.Encriptar(My.Settings.PassWS)).Replace("=", ""))
                 client.DefaultRequestHeaders.Accept.Add(New Headers.MediaTypeWithQualityHeaderValue("application/json"))
 
                 Dim response = client.GetAsync(String.Format("api/ControlAccesos/ComprobarTarjeta/{0}", Track.Substring(1))).Result 'lanzamos una llamda a la API REST para consultar la lista
@@ -195,7 +191,7 @@ Module Acceso_BD
             Using client As HttpClient = New HttpClient()
 
                 client.BaseAddress = New Uri(My.Settings.urlAPI)
-                client.DefaultRequestHeaders.UserAgent.ParseAdd((Cifrar.Encriptar(My.Settings.PassWS.ToString)).Replace("=", ""))
+                client.DefaultRequestHeaders.UserAgent.ParseAdd((Cifrar.Encriptar(My.Settings.PassWS)).Replace("=", ""))
                 client.DefaultRequestHeaders.Accept.Add(New Headers.MediaTypeWithQualityHeaderValue("application/json"))
 
                 Dim response = client.GetAsync(String.Format("api/ControlAccesos/ComprobarAcceso24/{0}", Codigo)).Result 'lanzamos una llamda a la API REST para consultar la lista
@@ -260,7 +256,7 @@ Module Acceso_BD
             Using client As HttpClient = New HttpClient()
 
                 client.BaseAddress = New Uri(My.Settings.urlAPI)
-                client.DefaultRequestHeaders.UserAgent.ParseAdd((Cifrar.Encriptar(My.Settings.PassWS.ToString)).Replace("=", ""))
+                client.DefaultRequestHeaders.UserAgent.ParseAdd((Cifrar.Encriptar(My.Settings.PassWS)).Replace("=", ""))
                 client.DefaultRequestHeaders.Accept.Add(New Headers.MediaTypeWithQualityHeaderValue("application/json"))
                 client.Timeout = TimeSpan.FromSeconds(1) 'le limitamos el timeout a 1 segundo
                 Dim response = client.GetAsync(String.Format("api/ControlAccesos/CompruebaAPI")).Result 'lanzamos una llamda a la API REST para consultar la lista

@@ -10,7 +10,7 @@ Public Class Acceso_Webservice
         Using client As Net.Http.HttpClient = New Net.Http.HttpClient()
             client.BaseAddress = New Uri(My.Settings.urlAPI)
             ' The service gets the encrypted password as User-Agent, with every "=" removed.
-            client.DefaultRequestHeaders.UserAgent.ParseAdd(Cifrar.Encriptar(My.Settings.PassWS.ToString).Replace("=", ""))
+            client.DefaultRequestHeaders.UserAgent.ParseAdd(Cifrar.Encriptar(My.Settings.PassWS).Replace("=", ""))
             client.DefaultRequestHeaders.Accept.Add(New Net.Http.Headers.MediaTypeWithQualityHeaderValue("application/json"))
 
             Dim Response As Net.Http.HttpResponseMessage = client.GetAsync(String.Format("api/ControlAccesos/ObtenerCliente/{0}", Track)).Result()

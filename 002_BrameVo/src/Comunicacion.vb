@@ -46,7 +46,7 @@ Public Class Comunicacion
 
     Public Shared RutaCSV As String
 
-    Public Shared EstadoConexion As Integer = 1   ' Comprobamos que hay conexion a la red
+    Public Shared EstadoConexion As Integer = Conexion.CONECTADO   ' Comprobamos que hay conexion a la red
     Public Shared EstadoOntrack As Integer = 0    ' Comprobamos que se esta ejecutando ontrack
 
 
@@ -83,8 +83,8 @@ Public Class Comunicacion
 
         Try
             'Obtención del Directorio
-            RutaCSV = archini.GetString("ArchivosCSV", "RutaArchivos", "").ToString
-            If RutaCSV.ToString.EndsWith("\") = False Then RutaCSV = RutaCSV + "\"
+            RutaCSV = archini.GetString("ArchivosCSV", "RutaArchivos", "")
+            If RutaCSV.EndsWith("\") = False Then RutaCSV = RutaCSV + "\"
             WriteTerminalWin("Ruta de trabajo CSV locales: " + RutaCSV)
 
             WriteTerminalWin("Fichero: " & InformacionFichero("ABONADOS.CSV"))
@@ -149,11 +149,11 @@ Public Class Comunicacion
 
             If Codigo <> "0" And IsNumeric(Codigo) Then
                 mCodigo = Mid(Codigo, 4, 10)
-                Tarjeta1 = tarjeta.Substring(1).ToString
+                Tarjeta1 = tarjeta.Substring(1)
             Else
                 mCodigo = "0"
                 If Not String.IsNullOrEmpty(tarjeta) Then
-                    Tarjeta1 = tarjeta.Substring(1).ToString
+                    Tarjeta1 = tarjeta.Substring(1)
                 Else
                     Tarjeta1 = " "
                 End If
@@ -220,25 +220,25 @@ Public Class Comunicacion
     Private Sub ErrorAcceso(ByVal Acceso As Byte, ByVal Codigo As String)
         On Error GoTo ControlErrores
         Select Case Acceso
-            Case 1, 6
+            Case NO_EXISTENTE, TARJETA_INEXISTENTE
                 CargarAcceso(Codigo, MensajeIDINCORRECTA)
                 If ComprobarConexion() Then Mail.EnvioMail(devolverEmail(GNinstalacion), "Error Acceso: Tarjeta no identificada", " La tarjeta usada ha sido : " & tarjeta)
-            Case 2
+            Case SOCIO_DE_BAJA
                 CargarAcceso(Codigo, MensajeBAJA)
                 If ComprobarConexion() Then Mail.EnvioMail(devolverEmail(GNinstalacion), "Error Acceso: Socio de Baja", "Número de Socio: " & Codigo)
-            Case 3
+            Case SOCIO_RECIBOS_DEVUELTOS
                 CargarAcceso(Codigo, MensajeRECDEV)
                 If ComprobarConexion() Then Mail.EnvioMail(devolverEmail(GNinstalacion), "Error Acceso: Socio con recibos devueltos", "Número de Socio: " & Codigo & " Tarjeta: " & tarjeta)
-            Case 7
+            Case NO_SOCIO
                 CargarAcceso(Codigo, "SOCIO MARCADO COMO NO ABONADO")
                 If ComprobarConexion() Then Mail.EnvioMail(devolverEmail(GNinstalacion), "Error Acceso: No abonado", "Número de Socio: " & Codigo & " Tarjeta: " & tarjeta)
-            Case 4
+            Case SOCIO_ALTA_POSTERIOR
                 CargarAcceso(Codigo, "SOCIO CON ALTA POSTERIOR AL DIA DE HOY")
                 If ComprobarConexion() Then Mail.EnvioMail(devolverEmail(GNinstalacion), "Error Acceso: Socio con alta posterior al día de hoy", "Número de Socio: " & Codigo)
-            Case 8
+            Case MAXIMO_NUMERO_ACCESOS
                 CargarAcceso(Codigo, "CUOTA MANTENIMIENTO MÁXIMO NÚMERO DE ACCESOS SUPERADO")
                 If ComprobarConexion() Then Mail.EnvioMail(devolverEmail(GNinstalacion), "Error Acceso: Cuota de mantenimiento máximo número de accesos Superado", "Número de Socio: " & Codigo)
-            Case 9
+            Case USUARIO_BLOQUEADO
                 CargarAcceso(Codigo, "USUARIO BLOQUEADO")
                 If ComprobarConexion() Then Mail.EnvioMail(devolverEmail(GNinstalacion), "Error Acceso: Usuario Bloqueado", "Número de Socio: " & Codigo)
             Case Else
@@ -298,7 +298,7 @@ ControlErrores:
             BioNET = New KNet.BioNet
 
             leer_config()
-            EstadoConexion = 1   ' Comprobamos que hay conexion a la red
+            EstadoConexion = Conexion.CONECTADO   ' Comprobamos que hay conexion a la red
 
             CargarMensajesBD(MensajeOk, MensajeBAJA, MensajeRECDEV,
                              MensajeERROR, MensajeIDINCORRECTA, TiempoApertura)
@@ -324,7 +324,7 @@ ControlErrores:
     End Sub
 
 
-    Private Sub frmDemoBioMax2_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) _
+    Private Sub Comunicacion_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) _
     Handles Me.FormClosed
         ' Evalua el estado del control de accesos y lo cierra apropiadamente.
         ' Se elimina el BioNet para liberar el enlace con la DLL
@@ -359,7 +359,7 @@ ControlErrores:
 
     Private Sub cmdSalir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSalir.Click
         ' Se sale de la aplicacion. El cierre (depurado) se realiza en el siguiente evento 
-        ' (frmDemoBioMax2_FormClosed).
+        ' (Comunicacion_FormClosed).
         Me.Close()
 
     End Sub
@@ -369,7 +369,7 @@ ControlErrores:
         ' interactuara con la interface grafica.
         ' 08/03/2010: Se relaciona el timer con el indicador luminico
         If Acceso_BD.ReComprobarConexion() = True Then
-            EstadoConexion = 1
+            EstadoConexion = Conexion.CONECTADO
             indicadorConexion.Image = My.Resources.Conexion
             Timer1.Enabled = False
         Else
@@ -439,9 +439,6 @@ ControlErrores:
 
 
     Private Sub RegistrarEntradaVIP(ByVal Codigo As String, ByVal Entrada As Boolean)
-        Dim ua As String
-        Dim ub As DataTable
-
         Try
             If Acceso_BD.ComprobarConexion() = True Then
 
@@ -460,9 +457,6 @@ ControlErrores:
     End Sub
 
     Private Sub RegistrarAcceso(ByVal Track As String, ByVal Codigo As String, ByVal Entrada As Boolean)
-        Dim ua As String
-        Dim ub As DataTable
-
         Try
             If Acceso_BD.ComprobarConexion() = True Then
 
@@ -504,12 +498,12 @@ ControlErrores:
                 AbrirPuerta()
 
                 If Acceso_BD.ComprobarConexion = True Then
-                    EstadoConexion = 1
+                    EstadoConexion = Conexion.CONECTADO
                     indicadorConexion.Image = My.Resources.Conexion
                     ResultadoComprobar = ComprobarTarjeta(Track, Instalacion_Abonado)
                     RegistrarAcceso(Track, Instalacion_Abonado, False)
                 Else
-                    ResultadoComprobar = 0
+                    ResultadoComprobar = CORRECTO
                     Instalacion_Abonado = "0"
 
                     If Timer1.Enabled = False Then
@@ -524,12 +518,12 @@ ControlErrores:
             Else
 
                 If Acceso_BD.ComprobarConexion = True Then
-                    EstadoConexion = 1
+                    EstadoConexion = Conexion.CONECTADO
                     indicadorConexion.Image = My.Resources.Conexion
                     ResultadoComprobar = ComprobarTarjeta(Track, Instalacion_Abonado)
 
                 Else
-                    ResultadoComprobar = 0
+                    ResultadoComprobar = CORRECTO
                     Instalacion_Abonado = "0"
 
                     If Timer1.Enabled = False Then
@@ -545,14 +539,14 @@ ControlErrores:
                 Select Case ResultadoComprobar
 
 
-                    Case 5 'Socio Vip
+                    Case SOCIO_VIP 'Socio Vip
 
 
                         AbrirPuerta()
                         CargarAcceso_vip(Instalacion_Abonado, MensajeOk)
                         RegistrarEntradaVIP(Instalacion_Abonado, True)
 
-                    Case 0
+                    Case CORRECTO
 
 
                         If Acceso_BD.ComprobarConexion() = True Then
@@ -561,17 +555,17 @@ ControlErrores:
                             ResultadoLectura = Acceso_BD.ComprobarAcceso(Instalacion_Abonado)
 
                         Else
-                            ResultadoLectura = 0
+                            ResultadoLectura = CORRECTO
 
                         End If
                         Select Case ResultadoLectura
 
-                            Case 0 'Si hay autorizacion de acceso
+                            Case CORRECTO 'Si hay autorizacion de acceso
                                 AbrirPuerta()
                                 CargarAcceso(Instalacion_Abonado, MensajeOk)
                                 If Acceso_BD.ComprobarConexion() = True Then RegistrarAcceso(Track, Instalacion_Abonado, True)
 
-                            Case 3 ' Si hay aviso de recibos devueltos
+                            Case SOCIO_RECIBOS_DEVUELTOS ' Si hay aviso de recibos devueltos
                                 AbrirPuerta()
 
                                 If Acceso_BD.ComprobarConexion() = True Then RegistrarAcceso(Track, Instalacion_Abonado, True)
@@ -579,27 +573,27 @@ ControlErrores:
                                 ErrorAcceso(ResultadoLectura, Instalacion_Abonado)
 
 
-                            Case 9 'Cliente bloqueado
+                            Case USUARIO_BLOQUEADO 'Cliente bloqueado
                                 AbrirPuerta()
                                 If Acceso_BD.ComprobarConexion() = True Then RegistrarAcceso(Track, Instalacion_Abonado, True)
 
                                 ErrorAcceso(ResultadoLectura, Instalacion_Abonado)
 
 
-                            Case 7 'Socio no abonado
+                            Case NO_SOCIO 'Socio no abonado
                                 ErrorAcceso(ResultadoLectura, Instalacion_Abonado)
 
                             Case Else
                                 ErrorAcceso(ResultadoLectura, Instalacion_Abonado)
 
                         End Select
-                    Case 6
+                    Case TARJETA_INEXISTENTE
                         ErrorAcceso(ResultadoComprobar, Instalacion_Abonado)
                 End Select
             End If
 
         Catch Err As Exception
-            WriteTerminalWin("Error al leer LLave: " & Err.Message.ToString)
+            WriteTerminalWin("Error al leer LLave: " & Err.Message)
         End Try
 
         EstadoOntrack = 0
@@ -607,15 +601,14 @@ ControlErrores:
 
     Public Sub GrabarAcceso(ByVal Instalacion_Abonado As Integer, ByVal Codigo As Long, ByVal Entrada As Boolean)
         'Variables para obtener el Mensaje del Alumno
-        Dim httpMessage As String = ""
         Dim apiUri As String = ""
 
         'Obtenemos el mensaje si existe
-        Using dt As HttpClient = New HttpClient()
+        Using client As HttpClient = New HttpClient()
 
-            dt.BaseAddress = New Uri(My.Settings.urlAPI)
-            dt.DefaultRequestHeaders.UserAgent.ParseAdd(Cifrar.Encriptar(My.Settings.PassWS.ToString).Replace("=", ""))
-            dt.DefaultRequestHeaders.Accept.Add(New System.Net.Http.Headers.MediaTypeWithQualityHeaderValue("application/json"))
+            client.BaseAddress = New Uri(My.Settings.urlAPI)
+            client.DefaultRequestHeaders.UserAgent.ParseAdd(Cifrar.Encriptar(My.Settings.PassWS).Replace("=", ""))
+            client.DefaultRequestHeaders.Accept.Add(New System.Net.Http.Headers.MediaTypeWithQualityHeaderValue("application/json"))
 
             'Obtenemos el Mensaje
             If Entrada = True Then
@@ -625,7 +618,7 @@ ControlErrores:
             End If
 
 
-            Dim response = dt.PostAsync(apiUri, Nothing).Result
+            Dim response = client.PostAsync(apiUri, Nothing).Result
             If response.IsSuccessStatusCode Then
             Else
                 Mail.EnvioMail("controlaccesos@empresa.example", "Instalacion: " + My.Settings.CodInstalacion & "Error: " + apiUri, CInt(response.StatusCode) & " : Message - " + response.ReasonPhrase + " Servidor: " + My.Settings.urlAPI)
@@ -680,7 +673,6 @@ ControlErrores:
             VersionDeploy = ApplicationDeployment.CurrentDeployment.CurrentVersion
 
             strVersion = "Versión: " & VersionDeploy.Major & "." & VersionDeploy.Minor & "." & VersionDeploy.Build & "." & VersionDeploy.Revision
-            VersionDeploy = Nothing
         End If
 
         Label1.Text = strVersion

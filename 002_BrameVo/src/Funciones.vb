@@ -2,13 +2,13 @@ Imports System.Net.Http
 
 
 Module Funciones
-    Dim BaseAddress As String = My.Settings.urlAPI.ToString()
+    Dim BaseAddress As String = My.Settings.urlAPI
     Public Function ComprobarAccesoBD(ByVal Codigo As Long, ByVal CodInstalacion As Integer, ByVal Entrada As Boolean) As Byte
         Dim respuesta As New List(Of String)
         Using client As HttpClient = New HttpClient()
 
             client.BaseAddress = New Uri(BaseAddress)
-            client.DefaultRequestHeaders.UserAgent.ParseAdd((Cifrar.Encriptar(My.Settings.PassWS.ToString)).Replace("=", ""))
+            client.DefaultRequestHeaders.UserAgent.ParseAdd((Cifrar.Encriptar(My.Settings.PassWS)).Replace("=", ""))
             client.DefaultRequestHeaders.Accept.Add(New Headers.MediaTypeWithQualityHeaderValue("application/json"))
 
 
@@ -30,7 +30,7 @@ Module Funciones
         Using client As HttpClient = New HttpClient()
 
             client.BaseAddress = New Uri(BaseAddress)
-            client.DefaultRequestHeaders.UserAgent.ParseAdd((Cifrar.Encriptar(My.Settings.PassWS.ToString)).Replace("=", ""))
+            client.DefaultRequestHeaders.UserAgent.ParseAdd((Cifrar.Encriptar(My.Settings.PassWS)).Replace("=", ""))
             client.DefaultRequestHeaders.Accept.Add(New Headers.MediaTypeWithQualityHeaderValue("application/json"))
 
 
@@ -55,7 +55,7 @@ Module Funciones
         Using client As HttpClient = New HttpClient()
 
             client.BaseAddress = New Uri(BaseAddress)
-            client.DefaultRequestHeaders.UserAgent.ParseAdd((Cifrar.Encriptar(My.Settings.PassWS.ToString)).Replace("=", ""))
+            client.DefaultRequestHeaders.UserAgent.ParseAdd((Cifrar.Encriptar(My.Settings.PassWS)).Replace("=", ""))
             client.DefaultRequestHeaders.Accept.Add(New Headers.MediaTypeWithQualityHeaderValue("application/json"))
 
             Dim response = client.GetAsync(String.Format("api/ControlAccesos/CargarMensajes/{0}", CodInstalacion)).Result 'lanzamos una llamda a la API REST para consultar la lista
@@ -72,7 +72,7 @@ Module Funciones
         Using client As HttpClient = New HttpClient()
 
             client.BaseAddress = New Uri(BaseAddress)
-            client.DefaultRequestHeaders.UserAgent.ParseAdd((Cifrar.Encriptar(My.Settings.PassWS.ToString)).Replace("=", ""))
+            client.DefaultRequestHeaders.UserAgent.ParseAdd((Cifrar.Encriptar(My.Settings.PassWS)).Replace("=", ""))
             client.DefaultRequestHeaders.Accept.Add(New Headers.MediaTypeWithQualityHeaderValue("application/json"))
 
 
@@ -91,7 +91,7 @@ Module Funciones
         Using client As HttpClient = New HttpClient()
 
             client.BaseAddress = New Uri(BaseAddress)
-            client.DefaultRequestHeaders.UserAgent.ParseAdd((Cifrar.Encriptar(My.Settings.PassWS.ToString)).Replace("=", ""))
+            client.DefaultRequestHeaders.UserAgent.ParseAdd((Cifrar.Encriptar(My.Settings.PassWS)).Replace("=", ""))
             client.DefaultRequestHeaders.Accept.Add(New Headers.MediaTypeWithQualityHeaderValue("application/json"))
 
 
@@ -114,7 +114,7 @@ Module Funciones
         Using client As HttpClient = New HttpClient()
 
             client.BaseAddress = New Uri(BaseAddress)
-            client.DefaultRequestHeaders.UserAgent.ParseAdd((Cifrar.Encriptar(My.Settings.PassWS.ToString)).Replace("=", ""))
+            client.DefaultRequestHeaders.UserAgent.ParseAdd((Cifrar.Encriptar(My.Settings.PassWS)).Replace("=", ""))
             client.DefaultRequestHeaders.Accept.Add(New Headers.MediaTypeWithQualityHeaderValue("application/json"))
 
 
@@ -140,7 +140,7 @@ Module Funciones
         Using client As HttpClient = New HttpClient()
 
             client.BaseAddress = New Uri(BaseAddress)
-            client.DefaultRequestHeaders.UserAgent.ParseAdd((Cifrar.Encriptar(My.Settings.PassWS.ToString)).Replace("=", ""))
+            client.DefaultRequestHeaders.UserAgent.ParseAdd((Cifrar.Encriptar(My.Settings.PassWS)).Replace("=", ""))
             client.DefaultRequestHeaders.Accept.Add(New Headers.MediaTypeWithQualityHeaderValue("application/json"))
 
             Dim response As HttpResponseMessage

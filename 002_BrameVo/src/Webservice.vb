@@ -41,7 +41,6 @@ Module Webservice
             WebRequest.Method = "GET"
             WebRequest.Referer = UrlRequest
 
-            WebRequest.CookieContainer = New CookieContainer()
             ' The request carries the module's cookies, which are Nothing on the first call.
             WebRequest.CookieContainer = cookies
 
@@ -95,7 +94,6 @@ Module Webservice
             WebRequest.Method = "POST"
             WebRequest.Referer = UrlRequest
 
-            WebRequest.CookieContainer = New CookieContainer()
             WebRequest.CookieContainer = cookies
 
             If Entrada Then
@@ -208,7 +206,6 @@ Module Webservice
             WebRequest.Method = "PUT"
             WebRequest.Referer = UrlRequest
 
-            WebRequest.CookieContainer = New CookieContainer()
             WebRequest.CookieContainer = cookies
             'Vaciamos la cadena 
             Imagen = Replace(Imagen, vbCrLf, "")
@@ -254,7 +251,6 @@ Module Webservice
             WebRequest.Method = "GET"
             WebRequest.Referer = UrlRequest
 
-            WebRequest.CookieContainer = New CookieContainer()
             WebRequest.CookieContainer = cookies
 
             WebResponse = DirectCast(WebRequest.GetResponse(), HttpWebResponse)
