@@ -51,7 +51,7 @@ Public Class AccessReader
     End Structure
 
 
-    Sub New(ByVal Id_Nuevo As Byte, ByVal Nombre_Nuevo As String, ByVal Ip_Nueva As String, ByRef b As Byte, ByVal InstAcceso As Integer, ByVal Instalacion As String, ByVal EsEntrada As Boolean, ByVal EntradaSalida As Boolean)
+    Sub New(ByVal Id_Nuevo As Byte, ByVal Nombre_Nuevo As String, ByVal Ip_Nueva As String, ByRef IdError As Byte, ByVal InstAcceso As Integer, ByVal NombreInstalacion As String, ByVal EsEntrada As Boolean, ByVal EntradaSalida As Boolean)
         Try
 
             Me.ErroresLectura = 0
@@ -60,7 +60,7 @@ Public Class AccessReader
             Me.Id = Id_Nuevo
             Me.Nombre = Nombre_Nuevo
             Me.Ip = Ip_Nueva
-            Me.NombreCentro = Instalacion
+            Me.NombreCentro = NombreInstalacion
             Me.InstalacionAcceso = InstAcceso
             Me.Entrada = EsEntrada
             Me.EntradaConfiguracion = Entrada
@@ -69,9 +69,9 @@ Public Class AccessReader
 
             BioMax2 = New BioNet
 
-            b = BioMax2.OpenPortTCP(Me.Ip, 1001, 0)
+            IdError = BioMax2.OpenPortTCP(Me.Ip, 1001, 0)
 
-            If b = 0 Then
+            If IdError = 0 Then
                 BioMax2.SetUpBiomax2(0)
             Else
                 Me.Finalize()
@@ -169,7 +169,6 @@ Public Class AccessReader
                     Track = CLng(Track).ToString("x8").ToUpper
                     EsEntrada = True
                 Else
-                    Track = Track
                     If MismaElectronicaEntradaSalida Then
                         EsEntrada = False
                     Else
@@ -254,8 +253,6 @@ Public Class AccessReader
         Try
             Dim Respuesta As Byte
             Dim Mensaje As String = ""
-            Dim encontrado As Boolean
-            encontrado = False
 
             Funciones.ObtenerCliente(Track, Instalacion, Codigo)
 
@@ -285,10 +282,10 @@ Public Class AccessReader
             If Entrada = True Then
                 Respuesta = Funciones.ComprobarAccesoBD(Codigo, Instalacion, Entrada)
             Else
-                Respuesta = 0
+                Respuesta = AccesoCorrecto
             End If
 
-            If Respuesta = 0 Then
+            If Respuesta = AccesoCorrecto Then
                 ' Buscar si existe en la BD
                 EsAccesoCorrecto(Entrada)
             Else
@@ -541,8 +538,8 @@ Public Class AccessReader
         Dim Payload As New NITGEN.SDK.NBioBSP.NBioAPI.Type.FIR_PAYLOAD
         Dim NBioAPI As New NITGEN.SDK.NBioBSP.NBioAPI
 
-        Sdk.NDSK_FIM2NSearchFP(Trim(Huellas.HUELLA1), Trim(Huellas.HUELLA2), FirBD1)
-        Sdk.NDSK_FIM2NSearchFP(HuellaLector, "", FirLE)
+        Sdk.NSDK_FIM2NSearchFP(Trim(Huellas.HUELLA1), Trim(Huellas.HUELLA2), FirBD1)
+        Sdk.NSDK_FIM2NSearchFP(HuellaLector, "", FirLE)
         Resultado = NBioAPI.VerifyMatch(FirBD1, FirLE, Resultado1, Payload)
 
 
@@ -600,7 +597,7 @@ Public Class AccessReader
 
     Private Function BuscarTarjeta(ByVal Track As String, ByRef Codigo As Long, ByRef Cliente As ClienteAccesoDTO) As Boolean
         Dim Encontrado As Boolean
-        Dim ClienteTarjeta As New ClienteAccesoDTO
+        Dim ClienteTarjeta As ClienteAccesoDTO
 
         ClienteTarjeta = ComunicacionBiomax.ClientesAcceso.Find(Function(p) p.CODTARJETA = Track)
         If IsNothing(ClienteTarjeta) Then
@@ -670,11 +667,11 @@ Public Class AccessReader
                     If Me.EntradaConfiguracion Then
                         Resultado = Funciones.ComprobarAccesoBD(Codigo, Instalacion, Entrada)
                     Else
-                        Resultado = 0
+                        Resultado = AccesoCorrecto
 
                     End If
 
-                    If Resultado = 0 Then
+                    If Resultado = AccesoCorrecto Then
                         EsAccesoCorrecto(Entrada)
                     Else
                         Respuesta = ObtenerMensaje(Resultado)
@@ -689,10 +686,10 @@ Public Class AccessReader
                 Me.CodigoTeclado = 0
                 Exit Sub
             Case Else
-                Me.CodigoTeclado = CLng(Me.CodigoTeclado.ToString & Key)
+                Me.CodigoTeclado = CLng(Me.CodigoTeclado & Key)
 
         End Select
-        EscribirDisplay(Me.CodigoTeclado.ToString, 5)
+        EscribirDisplay(Me.CodigoTeclado, 5)
     End Sub
 
 End Class

@@ -489,7 +489,7 @@ Public Class ComunicacionBiomax
 
             ' Values must follow the designer column order: CODIGO, MENSAJE, HORA, LECTOR,
             ' INSTALACION. HORA holds only the 24-hour time.
-            Dim NuevaFila() As String = {Codigo.ToString, Mensaje.ToString, Now.ToString("HH:mm:ss"), Lector.ToString, InstalacionAbonado.ToString}
+            Dim NuevaFila() As String = {Codigo.ToString, Mensaje.ToString, Now.ToString("HH:mm:ss"), Lector.ToString, InstalacionAbonado}
 
             Grid_Accesos.Rows.Add(NuevaFila)
 

@@ -9,7 +9,7 @@ Imports Splash
 
 
 Module Funciones
-    Private BaseAddress As String = My.Settings.urlAPI.ToString()
+    Private BaseAddress As String = My.Settings.urlAPI
 
     Function ComprobarAccesoBD(Codigo As Long, CodInstalacion As Integer, Entrada As Boolean) As Byte
 
@@ -17,7 +17,7 @@ Module Funciones
 
         Using client As New HttpClient
             client.BaseAddress = New Uri(BaseAddress)
-            client.DefaultRequestHeaders.UserAgent.ParseAdd(Cifrar.Encriptar(My.Settings.PassWS.ToString()).Replace("=", ""))
+            client.DefaultRequestHeaders.UserAgent.ParseAdd(Cifrar.Encriptar(My.Settings.PassWS).Replace("=", ""))
 
             client.DefaultRequestHeaders.Accept.Add(New MediaTypeWithQualityHeaderValue("application/json"))
             Dim response = client.GetAsync(String.Format("api/ControlAccesos/ComprobarAcceso/{0}/{1}/{2}", Codigo, CodInstalacion, Entrada)).Result
@@ -34,7 +34,7 @@ Module Funciones
     Function CargarLectoresBD(CodInstalacion As Integer, ByRef Lectores As List(Of String)) As Boolean
         Using client As New HttpClient
             client.BaseAddress = New Uri(BaseAddress)
-            client.DefaultRequestHeaders.UserAgent.ParseAdd(Cifrar.Encriptar(My.Settings.PassWS.ToString()).Replace("=", ""))
+            client.DefaultRequestHeaders.UserAgent.ParseAdd(Cifrar.Encriptar(My.Settings.PassWS).Replace("=", ""))
             client.DefaultRequestHeaders.Accept.Add(New MediaTypeWithQualityHeaderValue("application/json"))
             Dim response = client.GetAsync(String.Format("api/ControlAccesos/CargarLectoresBD/{0}", CodInstalacion)).Result
 
@@ -44,7 +44,7 @@ Module Funciones
             Else
             End If
 
-            If Lectores.ToList().Count > 0 Then
+            If Lectores.Count > 0 Then
                 Return True
             Else
                 Return False
@@ -55,7 +55,7 @@ Module Funciones
     Sub CargarMensajes(CodInstalacion As Integer, ByRef MensajesLector As List(Of String), TiempoApertura As Integer)
         Using client As New HttpClient
             client.BaseAddress = New Uri(BaseAddress)
-            client.DefaultRequestHeaders.UserAgent.ParseAdd(Cifrar.Encriptar(My.Settings.PassWS.ToString()).Replace("=", ""))
+            client.DefaultRequestHeaders.UserAgent.ParseAdd(Cifrar.Encriptar(My.Settings.PassWS).Replace("=", ""))
             client.DefaultRequestHeaders.Accept.Add(New MediaTypeWithQualityHeaderValue("application/json"))
             Dim response = client.GetAsync(String.Format("api/ControlAccesos/CargarMensajes/{0}", CodInstalacion)).Result
             If response.IsSuccessStatusCode Then
@@ -72,7 +72,7 @@ Module Funciones
 
         Using client As New HttpClient
             client.BaseAddress = New Uri(BaseAddress)
-            client.DefaultRequestHeaders.UserAgent.ParseAdd(Cifrar.Encriptar(My.Settings.PassWS.ToString()).Replace("=", ""))
+            client.DefaultRequestHeaders.UserAgent.ParseAdd(Cifrar.Encriptar(My.Settings.PassWS).Replace("=", ""))
             client.DefaultRequestHeaders.Accept.Add(New MediaTypeWithQualityHeaderValue("application/json"))
             Dim response = client.GetAsync(String.Format("api/ControlAccesos/ObtenerNombreCentro/{0}", CodInstalacion)).Result
             If response.IsSuccessStatusCode Then
@@ -90,7 +90,7 @@ Module Funciones
 
         Using client As New HttpClient
             client.BaseAddress = New Uri(BaseAddress)
-            client.DefaultRequestHeaders.UserAgent.ParseAdd(Cifrar.Encriptar(My.Settings.PassWS.ToString()).Replace("=", ""))
+            client.DefaultRequestHeaders.UserAgent.ParseAdd(Cifrar.Encriptar(My.Settings.PassWS).Replace("=", ""))
             client.DefaultRequestHeaders.Accept.Add(New MediaTypeWithQualityHeaderValue("application/json"))
             Dim result = client.GetAsync(String.Format("api/ControlAccesos/MismaElectronicaEntradaSalida/{0}", CodInstalacion)).Result
 
@@ -110,7 +110,7 @@ Module Funciones
 
         Using client As New HttpClient
             client.BaseAddress = New Uri(BaseAddress)
-            client.DefaultRequestHeaders.UserAgent.ParseAdd(Cifrar.Encriptar(My.Settings.PassWS.ToString()).Replace("=", ""))
+            client.DefaultRequestHeaders.UserAgent.ParseAdd(Cifrar.Encriptar(My.Settings.PassWS).Replace("=", ""))
             client.DefaultRequestHeaders.Accept.Add(New MediaTypeWithQualityHeaderValue("application/json"))
             Dim result = client.GetAsync(String.Format("api/ControlAccesos/ObtenerCliente/{0}", Track)).Result
 
@@ -133,7 +133,7 @@ Module Funciones
         Dim response As String = ""
         Using client As New HttpClient
             client.BaseAddress = New Uri(BaseAddress)
-            client.DefaultRequestHeaders.UserAgent.ParseAdd(Cifrar.Encriptar(My.Settings.PassWS.ToString()).Replace("=", ""))
+            client.DefaultRequestHeaders.UserAgent.ParseAdd(Cifrar.Encriptar(My.Settings.PassWS).Replace("=", ""))
             client.DefaultRequestHeaders.Accept.Add(New MediaTypeWithQualityHeaderValue("application/json"))
             Dim result = client.GetAsync(String.Format("api/ControlAccesos/CompruebaAccesoMinusvalidos/{0}/{1}", Instalacion, Codigo)).Result
 
@@ -151,23 +151,22 @@ Module Funciones
 
     End Function
     Sub GrabarAcceso(InstalacionAcceso As Integer, Codigo As Long, Instalacion As Integer, Entrada As Boolean)
-        Dim response As String = ""
-        Dim Mensaje As String = ""
+        Dim apiUri As String = ""
         Using client As New HttpClient
             client.BaseAddress = New Uri(BaseAddress)
-            client.DefaultRequestHeaders.UserAgent.ParseAdd(Cifrar.Encriptar(My.Settings.PassWS.ToString()).Replace("=", ""))
+            client.DefaultRequestHeaders.UserAgent.ParseAdd(Cifrar.Encriptar(My.Settings.PassWS).Replace("=", ""))
             client.DefaultRequestHeaders.Accept.Add(New MediaTypeWithQualityHeaderValue("application/json"))
             If Entrada Then
-                Mensaje = String.Format("api/ControlAccesos/GrabarAccesoEntrada/{0}/{1}/{2}", InstalacionAcceso, Codigo, Instalacion)
+                apiUri = String.Format("api/ControlAccesos/GrabarAccesoEntrada/{0}/{1}/{2}", InstalacionAcceso, Codigo, Instalacion)
             Else
-                Mensaje = String.Format("api/ControlAccesos/GrabarAccesoSalida/{0}/{1}/{2}", InstalacionAcceso, Codigo, Instalacion)
+                apiUri = String.Format("api/ControlAccesos/GrabarAccesoSalida/{0}/{1}/{2}", InstalacionAcceso, Codigo, Instalacion)
             End If
             client.Timeout = TimeSpan.FromSeconds(2)
-            Dim result = client.PostAsync(Mensaje, Nothing).Result
+            Dim result = client.PostAsync(apiUri, Nothing).Result
 
             If result.IsSuccessStatusCode Then
             Else
-                Mail.EnvioMail("controlaccesos@gestion.example", "Instalacion: " & My.Settings.CodInstalacion & "Error: " & Mensaje, result.StatusCode & " : Message - " & result.ReasonPhrase & " Servidor: " & BaseAddress)
+                Mail.EnvioMail("controlaccesos@gestion.example", "Instalacion: " & My.Settings.CodInstalacion & "Error: " & apiUri, result.StatusCode & " : Message - " & result.ReasonPhrase & " Servidor: " & BaseAddress)
             End If
         End Using
 
@@ -176,7 +175,7 @@ Module Funciones
         Dim response As New GrabacionHuellaDTO
         Using client As New HttpClient
             client.BaseAddress = New Uri(BaseAddress)
-            client.DefaultRequestHeaders.UserAgent.ParseAdd(Cifrar.Encriptar(My.Settings.PassWS.ToString()).Replace("=", ""))
+            client.DefaultRequestHeaders.UserAgent.ParseAdd(Cifrar.Encriptar(My.Settings.PassWS).Replace("=", ""))
             client.DefaultRequestHeaders.Accept.Add(New MediaTypeWithQualityHeaderValue("application/json"))
             Dim result = client.GetAsync(String.Format("api/ControlAccesos/ObtenerHuellas/{0}/{1}", CodInstalacion, Codigo)).Result
 
@@ -193,7 +192,7 @@ Module Funciones
 
         Using client As New HttpClient
             client.BaseAddress = New Uri(BaseAddress)
-            client.DefaultRequestHeaders.UserAgent.ParseAdd(Cifrar.Encriptar(My.Settings.PassWS.ToString()).Replace("=", ""))
+            client.DefaultRequestHeaders.UserAgent.ParseAdd(Cifrar.Encriptar(My.Settings.PassWS).Replace("=", ""))
             client.DefaultRequestHeaders.Accept.Add(New MediaTypeWithQualityHeaderValue("application/json"))
             Dim result = client.GetAsync(String.Format("api/ControlAccesos/accesoSinHuella/{0}/{1}", Instalacion, Codigo)).Result
 
@@ -214,7 +213,7 @@ Module Funciones
         Dim response As String = ""
         Using client As New HttpClient
             client.BaseAddress = New Uri(BaseAddress)
-            client.DefaultRequestHeaders.UserAgent.ParseAdd(Cifrar.Encriptar(My.Settings.PassWS.ToString()).Replace("=", ""))
+            client.DefaultRequestHeaders.UserAgent.ParseAdd(Cifrar.Encriptar(My.Settings.PassWS).Replace("=", ""))
             client.DefaultRequestHeaders.Accept.Add(New MediaTypeWithQualityHeaderValue("application/json"))
             Dim result = client.GetAsync(String.Format("api/ControlAccesos/ComprobarAccesoSimuladoBD/{0}/{1}", Instalacion, Codigo)).Result
 
@@ -236,7 +235,7 @@ Module Funciones
         Dim response As New List(Of ClienteAccesoDTO)
         Using client As New HttpClient
             client.BaseAddress = New Uri(BaseAddress)
-            client.DefaultRequestHeaders.UserAgent.ParseAdd(Cifrar.Encriptar(My.Settings.PassWS.ToString()).Replace("=", ""))
+            client.DefaultRequestHeaders.UserAgent.ParseAdd(Cifrar.Encriptar(My.Settings.PassWS).Replace("=", ""))
             client.DefaultRequestHeaders.Accept.Add(New MediaTypeWithQualityHeaderValue("application/json"))
             Dim result = client.GetAsync(String.Format("api/ControlAccesos/CargarClientes/{0}", CodInstalacion)).Result
 
@@ -256,7 +255,7 @@ Module Funciones
 
         Using client As New HttpClient
             client.BaseAddress = New Uri(BaseAddress)
-            client.DefaultRequestHeaders.UserAgent.ParseAdd(Cifrar.Encriptar(My.Settings.PassWS.ToString()).Replace("=", ""))
+            client.DefaultRequestHeaders.UserAgent.ParseAdd(Cifrar.Encriptar(My.Settings.PassWS).Replace("=", ""))
             client.DefaultRequestHeaders.Accept.Add(New MediaTypeWithQualityHeaderValue("application/json"))
             Dim result = client.GetAsync(String.Format("api/ControlAccesos/VerificaEntrada/{0}/{1}/{2}", CodInstalacion, Codigo, Numticket.Replace("/", "-"))).Result
 
@@ -279,7 +278,7 @@ Module Funciones
 
         Using client As New HttpClient
             client.BaseAddress = New Uri(BaseAddress)
-            client.DefaultRequestHeaders.UserAgent.ParseAdd(Cifrar.Encriptar(My.Settings.PassWS.ToString()).Replace("=", ""))
+            client.DefaultRequestHeaders.UserAgent.ParseAdd(Cifrar.Encriptar(My.Settings.PassWS).Replace("=", ""))
             client.DefaultRequestHeaders.Accept.Add(New MediaTypeWithQualityHeaderValue("application/json"))
             Dim result = client.GetAsync(String.Format("api/ControlAccesos/VerificaCurso/{0}/{1}/{2}", CodInstalacion, Codigo, Codcurso)).Result
 

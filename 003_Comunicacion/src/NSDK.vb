@@ -25,9 +25,9 @@ Public Class NSDK
     Public Function NSDK_IsSDKInstalled() As Boolean
         Try
             'NBioBSP
-            Dim Fileat As IO.FileAttributes = IO.File.GetAttributes("C:\Windows\System32\NBioBSP.dll")
+            IO.File.GetAttributes("C:\Windows\System32\NBioBSP.dll")
             'NSearch
-            Fileat = IO.File.GetAttributes("C:\Windows\System32\NSearch.dll")
+            IO.File.GetAttributes("C:\Windows\System32\NSearch.dll")
             Return True
         Catch ex As Exception
             Return False
@@ -45,7 +45,7 @@ Public Class NSDK
         NSDK_LoadDB = 0
         iRetVal = objNSearch.LoadDBFromFile(szFileName)
         If iRetVal <> NBioAPIERROR_NONE Then
-            MsgBox(NBioAPI.Error.GetErrorDescription(iRetVal).ToString, MsgBoxStyle.OkOnly, "Error")
+            MsgBox(NBioAPI.Error.GetErrorDescription(iRetVal), MsgBoxStyle.OkOnly, "Error")
             NSDK_LoadDB = 1
         End If
     End Function
@@ -55,7 +55,7 @@ Public Class NSDK
         NSDK_SaveDB = 0
         iRetVal = objNSearch.SaveDBToFile(szFileName)
         If iRetVal <> NBioAPIERROR_NONE Then
-            MsgBox(NBioAPI.Error.GetErrorDescription(CType(iRetVal, UInteger)).ToString, MsgBoxStyle.OkOnly, "Error")
+            MsgBox(NBioAPI.Error.GetErrorDescription(CType(iRetVal, UInteger)), MsgBoxStyle.OkOnly, "Error")
             NSDK_SaveDB = 1
         End If
     End Function
@@ -70,15 +70,15 @@ Public Class NSDK
         NSDK_AddFIR = 0
         iUser = Convert.ToUInt32(iUserID.ToString, 10)
 
-        sUserRES = NDSK_IdentifyUser(sUserFIR, 5)
+        sUserRES = NSDK_IdentifyUser(sUserFIR, 5)
         sUserRES = ""
 
         If sUserRES = "" Then
             Dim iRetVal As UInteger = 0
-            Dim iFPCount As NBioAPI.NSearch.FP_INFO()
-            iRetVal = objNSearch.AddFIR(sUserFIR, iUser, iFPCount)
+            Dim FPInfo As NBioAPI.NSearch.FP_INFO()
+            iRetVal = objNSearch.AddFIR(sUserFIR, iUser, FPInfo)
             If iRetVal <> NBioAPIERROR_NONE Then
-                MsgBox(NBioAPI.Error.GetErrorDescription(iRetVal).ToString, MsgBoxStyle.OkOnly, "Error")
+                MsgBox(NBioAPI.Error.GetErrorDescription(iRetVal), MsgBoxStyle.OkOnly, "Error")
                 NSDK_AddFIR = 1
             End If
         Else
@@ -100,23 +100,20 @@ Public Class NSDK
         iUser = iUserID
         iRetVal = objNSearch.RemoveUser(iUser)
         If iRetVal <> NBioAPIERROR_NONE Then
-            MsgBox(NBioAPI.Error.GetErrorDescription(iRetVal).ToString, MsgBoxStyle.Critical, "DelUser")
+            MsgBox(NBioAPI.Error.GetErrorDescription(iRetVal), MsgBoxStyle.Critical, "DelUser")
             NSDK_DelUser = 1
         End If
 
     End Function
 
     Public Function NSDK_DelAll() As Byte
-        Dim iUser As UInt32
         Dim iRetVal As UInt32
 
         NSDK_DelAll = 0
 
-        iUser = 0
-
         iRetVal = objNSearch.ClearDB()
         If iRetVal <> NBioAPIERROR_NONE Then
-            MsgBox(NBioAPI.Error.GetErrorDescription(iRetVal).ToString, MsgBoxStyle.Critical, "Del All")
+            MsgBox(NBioAPI.Error.GetErrorDescription(iRetVal), MsgBoxStyle.Critical, "Del All")
             NSDK_DelAll = 1
         End If
 
@@ -136,14 +133,14 @@ Public Class NSDK
     ''' Returns the matched user ID as text, or an empty string when nothing matches or the SDK call
     ''' fails. Callers in this class pass 5 as iSecurity.
     ''' </summary>
-    Public Function NDSK_IdentifyUser(ByRef sUserFIR As NBioAPI.Type.HFIR, ByRef iSecurity As Object) As String
+    Public Function NSDK_IdentifyUser(ByRef sUserFIR As NBioAPI.Type.HFIR, ByRef iSecurity As Object) As String
         Dim iRetVal As UInt32
         Dim id As NBioAPI.NSearch.FP_INFO
-        NDSK_IdentifyUser = ""
+        NSDK_IdentifyUser = ""
         iRetVal = objNSearch.IdentifyData(sUserFIR, iSecurity, id)
-        If iRetVal <> 0 Then
+        If iRetVal <> NBioAPIERROR_NONE Then
         Else
-            NDSK_IdentifyUser = id.ID.ToString
+            NSDK_IdentifyUser = id.ID.ToString
         End If
     End Function
 
@@ -152,12 +149,11 @@ Public Class NSDK
     ''' Returns 0 on success, 1 when the input lengths are rejected and 2 when the SDK import fails.
     ''' sUserFIR receives the converted handle.
     ''' </summary>
-    Public Function NDSK_FIM2NSearchFP(ByRef sUserFP1 As String, ByRef sUserFP2 As String, ByRef sUserFIR As NBioAPI.Type.HFIR) As [Byte]
-        NDSK_FIM2NSearchFP = 0
+    Public Function NSDK_FIM2NSearchFP(ByRef sUserFP1 As String, ByRef sUserFP2 As String, ByRef sUserFIR As NBioAPI.Type.HFIR) As [Byte]
+        NSDK_FIM2NSearchFP = 0
         Dim sUserFIM1() As [Byte]
         Dim sUserFIM2() As [Byte]
 
-        Dim FIDQualFP1 As Integer
         Dim MINCONV_DATA_TYPE As NBioAPI.Type.MINCONV_DATA_TYPE
         Dim MINCONVERT_SIZE As UInt32
         Dim TextEncodefp1 As New NBioAPI.Type.FIR_TEXTENCODE
@@ -172,32 +168,30 @@ Public Class NSDK
             ' A second template must have the same length as the first, since both are decoded
             ' into buffers sized from the first.
             If Len(sUserFP1) <> Len(sUserFP2) Then
-                NDSK_FIM2NSearchFP = 1
+                NSDK_FIM2NSearchFP = 1
             End If
         End If
 
-        If NDSK_FIM2NSearchFP = 0 Then
+        If NSDK_FIM2NSearchFP = 0 Then
             ' The hex text length selects the conversion: 800 characters mean 400 bytes with type
             ' 5, and 808 mean 404 bytes with type 7. Any other length returns 1 before the SDK is
             ' called.
             Select Case Len(sUserFP1)
                 Case 800
                     'House
-                    FIDQualFP1 = 5
                     MINCONVERT_SIZE = 400
                     MINCONV_DATA_TYPE = 5
                 Case 808
                     'casi nunca lo usamos
-                    FIDQualFP1 = 7
                     MINCONVERT_SIZE = 404
                     MINCONV_DATA_TYPE = 7
 
                 Case Else
-                    NDSK_FIM2NSearchFP = 1
+                    NSDK_FIM2NSearchFP = 1
             End Select
         End If
 
-        If NDSK_FIM2NSearchFP = 0 Then
+        If NSDK_FIM2NSearchFP = 0 Then
             ' 800 hex characters give CInt(800 / 2 - 1) = 399, so the array holds bytes 0 to 399:
             ' the 400 that MINCONVERT_SIZE declares. 808 characters give 404 bytes.
             ReDim sUserFIM1(0 To CInt(Len(sUserFP1) / 2 - 1))
@@ -235,12 +229,12 @@ Public Class NSDK
 
                 'Levanta errores
                 If iRetVal.ToString <> NBioAPIERROR_NONE Then
-                    MsgBox("Import Function Failed ! - " & NBioAPI.Error.GetErrorDescription(iRetVal).ToString & " [" & iRetVal.ToString & "]", MsgBoxStyle.Critical, "BioMaxFP2NSearchFP")
-                    NDSK_FIM2NSearchFP = 2
+                    MsgBox("Import Function Failed ! - " & NBioAPI.Error.GetErrorDescription(iRetVal) & " [" & iRetVal.ToString & "]", MsgBoxStyle.Critical, "BioMaxFP2NSearchFP")
+                    NSDK_FIM2NSearchFP = 2
                 Else
                 End If
             Else
-                NDSK_FIM2NSearchFP = 1
+                NSDK_FIM2NSearchFP = 1
             End If
         End If
     End Function
@@ -258,7 +252,7 @@ Public Class NSDK
         Dim iRetVal As UInt32
         iRetVal = m_BioAPI.Enroll(newFIR, Nothing)
 
-        If iRetVal <> 0 Then
+        If iRetVal <> NBioAPIERROR_NONE Then
             m_BioAPI.CloseDevice(NBioAPI.Type.DEVICE_ID.AUTO)
         Else
             m_BioAPI.CloseDevice(NBioAPI.Type.DEVICE_ID.AUTO)
@@ -272,22 +266,21 @@ Public Class NSDK
     ''' Returns Nothing after showing the SDK error when capture fails. The device is closed on both
     ''' paths.
     ''' </summary>
-    Public Function NDSK_GetHuella() As NBioAPI.Type.HFIR
+    Public Function NSDK_GetHuella() As NBioAPI.Type.HFIR
         'esta funcion se usara para xtraer la huella de lecto
         Dim sUserFIR As NBioAPI.Type.HFIR = Nothing
         Dim uFIR As NBioAPI.Type.HFIR = Nothing
 
         m_BioAPI.OpenDevice(NBioAPI.Type.DEVICE_ID.AUTO)
 
-        Dim buttonClicked As System.Windows.Forms.DialogResult
         Dim tFIR As New NBioAPI.Type.FIR_TEXTENCODE
 
         Dim iRetVal As UInt32
         iRetVal = m_BioAPI.Capture(uFIR)
 
-        If iRetVal <> 0 Then
+        If iRetVal <> NBioAPIERROR_NONE Then
             m_BioAPI.CloseDevice(NBioAPI.Type.DEVICE_ID.AUTO)
-            buttonClicked = MessageBox.Show(NBioAPI.Error.GetErrorDescription(iRetVal) & " [" & iRetVal.ToString & "]", "Error!", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            MessageBox.Show(NBioAPI.Error.GetErrorDescription(iRetVal) & " [" & iRetVal.ToString & "]", "Error!", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Else
             sUserFIR = uFIR
             m_BioAPI.CloseDevice(NBioAPI.Type.DEVICE_ID.AUTO)
@@ -311,15 +304,11 @@ Public Class NSDK
         Dim e_device_type As Short = NBioAPI.Type.DEVICE_ID.AUTO
         Dim oHFIR0 As New NBioAPI.Type.HFIR
         Dim temp_handle As New NBioAPI.Type.HFIR
-        Dim CAPTURED_FIR As New NBioAPI.Type.HFIR()
-        Dim payload As New NBioAPI.Type.FIR_PAYLOAD
-        Dim WindowOption As New NBioAPI.Type.WINDOW_OPTION
+        Dim CAPTURED_FIR As NBioAPI.Type.HFIR = Nothing
+        Dim payload As NBioAPI.Type.FIR_PAYLOAD = Nothing
+        Dim WindowOption As NBioAPI.Type.WINDOW_OPTION = Nothing
 
         Dim textFIR As NBioAPI.Type.FIR_TEXTENCODE
-        payload = Nothing
-        WindowOption = Nothing
-
-        CAPTURED_FIR = Nothing
         sQuality = ""
 
         m_BioAPI.OpenDevice(e_device_type)
@@ -328,11 +317,11 @@ Public Class NSDK
 
         ' On failure the method returns early, leaving sQuality empty and oHFIR and sHFIR
         ' unchanged.
-        If iRetVal = 0 Then
+        If iRetVal = NBioAPIERROR_NONE Then
             'Technology Hamster
             m_BioAPI.CloseDevice(NBioAPI.Type.DEVICE_ID.AUTO)
         Else
-            MsgBox(NBioAPI.Error.GetErrorDescription(iRetVal).ToString, MsgBoxStyle.Critical, "Error")
+            MsgBox(NBioAPI.Error.GetErrorDescription(iRetVal), MsgBoxStyle.Critical, "Error")
             Return
         End If
 
@@ -350,7 +339,7 @@ Public Class NSDK
         iRetVal = m_BioAPI.GetQualityInfo(bRealFIR, bFIR, qInfo) 'Obtener la calidad de la huella
 
 
-        If iRetVal = 0 Then
+        If iRetVal = NBioAPIERROR_NONE Then
             Dim i As Integer
             Dim j As Integer
 
@@ -399,26 +388,25 @@ Public Class NSDK
         Dim FIRBIOMAX As NBioAPI.Type.HFIR = Nothing
         Dim TempFIRBIOMAX As NBioAPI.Type.HFIR = Nothing
 
-        If NDSK_FIM2NSearchFP(sHuellaBio1, sHuellaBio2, FIRBIOMAX) = 0 Then
+        If NSDK_FIM2NSearchFP(sHuellaBio1, sHuellaBio2, FIRBIOMAX) = 0 Then
             NSDK_AddBio = 0
             Dim sUserFIR As NBioAPI.Type.HFIR
             Dim sUserRES As String
             Dim iUser As UInt32
 
             iUser = Convert.ToUInt32(iUserID.ToString, 10)
-            sUserRES = ""
 
-            sUserRES = NDSK_IdentifyUser(FIRBIOMAX, 5)
+            sUserRES = NSDK_IdentifyUser(FIRBIOMAX, 5)
             If sUserRES = "" Then
 
                 Dim iRetVal As UInteger = 0
-                Dim iFPCount As NBioAPI.NSearch.FP_INFO()
+                Dim FPInfo As NBioAPI.NSearch.FP_INFO()
 
-                iRetVal = objNSearch.AddFIR(FIRBIOMAX, iUser, iFPCount)
+                iRetVal = objNSearch.AddFIR(FIRBIOMAX, iUser, FPInfo)
 
 
                 If iRetVal <> NBioAPIERROR_NONE Then
-                    MsgBox(NBioAPI.Error.GetErrorDescription(iRetVal).ToString, MsgBoxStyle.OkOnly, "Error")
+                    MsgBox(NBioAPI.Error.GetErrorDescription(iRetVal), MsgBoxStyle.OkOnly, "Error")
                 Else
                     NSDK_AddBio = 1
                 End If
@@ -429,8 +417,8 @@ Public Class NSDK
 
     End Function
 
-    Public Function NDSK_GetHuellaHV(ByRef vMinutiae1 As Object, ByRef vMinutiae2 As Object) As Byte
-        NDSK_GetHuellaHV = 0
+    Public Function NSDK_GetHuellaHV(ByRef vMinutiae1 As Object, ByRef vMinutiae2 As Object) As Byte
+        NSDK_GetHuellaHV = 0
         Dim sUserRES As String = ""
         Dim sUserFIR As NBioAPI.Type.HFIR = Nothing
         Dim SourceFIR As NBioAPI.Type.FIR_TEXTENCODE = Nothing
@@ -439,7 +427,7 @@ Public Class NSDK
         Dim des As New NBioAPI.Export.EXPORT_DATA
 
 
-        NDSK_GetHuellaHV = 0
+        NSDK_GetHuellaHV = 0
 
         Dim sourceFP As NBioAPI.Type.HFIR = Nothing
 
@@ -451,11 +439,11 @@ Public Class NSDK
         Dim iRetVal As UInt32
         iRetVal = m_BioAPI.Enroll(newFIR, Nothing)
 
-        If iRetVal <> 0 Then
+        If iRetVal <> NBioAPIERROR_NONE Then
             m_BioAPI.CloseDevice(NBioAPI.Type.DEVICE_ID.AUTO)
 
             MessageBox.Show(NBioAPI.Error.GetErrorDescription(iRetVal) & " [" & iRetVal.ToString & "]", "Error!", MessageBoxButtons.OK, MessageBoxIcon.Error)
-        ElseIf iRetVal = 0 Then
+        ElseIf iRetVal = NBioAPIERROR_NONE Then
 
 
             m_BioAPI.CloseDevice(NBioAPI.Type.DEVICE_ID.AUTO)
@@ -471,7 +459,7 @@ Public Class NSDK
             End If
 
         Else
-            NDSK_GetHuellaHV = 1
+            NSDK_GetHuellaHV = 1
         End If
 
 
@@ -489,9 +477,8 @@ Public Class NSDK
 
         'Verificar Estatus del lecto
         iRetValAPIV = m_BioAPI.GetVersion(Version)
-        If iRetValAPIV <> 0 Then
-            Dim buttonClicked As System.Windows.Forms.DialogResult
-            buttonClicked = MessageBox.Show(NBioAPI.Error.GetErrorDescription(iRetValAPIV) & " [" & iRetValAPIV.ToString & "]", "Error!", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        If iRetValAPIV <> NBioAPIERROR_NONE Then
+            MessageBox.Show(NBioAPI.Error.GetErrorDescription(iRetValAPIV) & " [" & iRetValAPIV.ToString & "]", "Error!", MessageBoxButtons.OK, MessageBoxIcon.Error)
             sInfo = NBioAPI.Error.GetErrorDescription(iRetValAPIV) & iRetValAPIV.ToString
 
         Else
@@ -500,7 +487,7 @@ Public Class NSDK
         Return iRetValAPIV
     End Function
 
-    Public Function NDSK_InstantMaching(ByVal Huella1 As String, ByVal Huella2 As String) As Boolean
+    Public Function NSDK_InstantMaching(ByVal Huella1 As String, ByVal Huella2 As String) As Boolean
     End Function
 
     ''' <summary>
