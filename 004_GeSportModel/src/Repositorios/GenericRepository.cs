@@ -38,7 +38,7 @@ namespace GeSportModel.Repositorios
                 where entry.EntityKey != null select entry.Entity);
             context.Refresh(RefreshMode.ClientWins, refreshableObjects);
 
-            return ((IObjectContextAdapter)context).ObjectContext;
+            return context;
         }
 
         #region GET All
@@ -78,17 +78,15 @@ namespace GeSportModel.Repositorios
         {
             try
             {
-                var deletedObjects = GetContext().ObjectStateManager.GetObjectStateEntries(EntityState.Added);
-                foreach (var entry in deletedObjects)
+                var addedEntries = GetContext().ObjectStateManager.GetObjectStateEntries(EntityState.Added);
+                foreach (var entry in addedEntries)
                 {
-                    TEntity obj = new TEntity();
-                    obj = (TEntity)entry.Entity;
+                    TEntity obj = (TEntity)entry.Entity;
                     _Context.CreateDbSet<TEntity>().Remove(obj);
                 }
             }
-            catch (Exception e)
+            catch (Exception)
             {
-                var error = e.Message;
             }
             
             _Context.CreateDbSet<TEntity>().Add(Entity);

@@ -1974,9 +1974,8 @@ namespace GeSportModel.Application.Adapters
                 Entity.CODCAJA = DTO.CODCAJA;
                 Entity.ACCION = DTO.ACCION;
             }
-            catch (Exception ex)
+            catch (Exception)
             {
-                string error = ex.Message;
             }
         }
 
@@ -1986,9 +1985,8 @@ namespace GeSportModel.Application.Adapters
             {
                 Entity.IMPORTE = DTO.IMPORTE;
             }
-            catch (Exception ex)
+            catch (Exception)
             {
-                string error = ex.Message;
             }
         }
 

@@ -34,15 +34,15 @@ namespace GeSportModel.Application.Adapters
 
         public static List<AbonadosFilter> Get(IEnumerable<MOVTOSCOMPRAS> registerList)
         {
-            List<AbonadosFilter> UsuarioViewList = new List<AbonadosFilter>();
+            List<AbonadosFilter> MovtosComprasViewList = new List<AbonadosFilter>();
 
             if (registerList == null)
-                return UsuarioViewList;
+                return MovtosComprasViewList;
 
             foreach (MOVTOSCOMPRAS register in registerList)
-                UsuarioViewList.Add(Get(register));
+                MovtosComprasViewList.Add(Get(register));
 
-            return UsuarioViewList;
+            return MovtosComprasViewList;
         }
 
         public static void Set(AbonadosFilter r, ref MOVTOSCOMPRAS registerDB)
