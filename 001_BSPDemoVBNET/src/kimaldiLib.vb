@@ -230,8 +230,9 @@ Module kimaldiLib
         End Select
         Select Case [Type]
             Case 1
-                Str2IP(sValPar, bValIP)
-                sRetPar = Hex2(bValIP(1)) + Hex2(bValIP(2)) + Hex2(bValIP(3)) + Hex2(bValIP(4))
+                If (Str2IP(sValPar, bValIP) = 0) Then
+                    sRetPar = Hex2(bValIP(1)) + Hex2(bValIP(2)) + Hex2(bValIP(3)) + Hex2(bValIP(4))
+                End If
 
             Case 2
                 ' Values outside the Short range raise an overflow instead of returning "".
