@@ -31,7 +31,7 @@ Module Acceso_BD
 
                     Return respuesta
                 Else
-                    devolverEmail = My.Settings.ipLector
+                    devolverEmail = ""
                     Mail.EnvioMail("controlaccesos@empresa.example", "Instalacion: " & My.Settings.CodInstalacion & "Error: " & String.Format("api/ControlAccesos/ObtenerIpLector/{0}", My.Settings.CodInstalacion), response.StatusCode & " : Message - " & response.ReasonPhrase & " Servidor: " & My.Settings.urlAPI)
                 End If
 
@@ -40,7 +40,7 @@ Module Acceso_BD
 
         Catch ex As Exception
             Mail.EnvioMail("controlaccesos@empresa.example", "Instalacion: " & My.Settings.CodInstalacion & "Error: " & String.Format("api/ControlAccesos/ObtenerIpLector/{0}", My.Settings.CodInstalacion), ex.ToString & " Servidor: " & My.Settings.urlAPI)
-            Return My.Settings.ipLector
+            Return ""
 
         End Try
     End Function
@@ -310,6 +310,7 @@ Module Acceso_BD
 
         Try
             Dim webResponse As WebResponse = webRequest.GetResponse()
+            webResponse.Close()
 
             'Si la ejecución llega a este punto es que no ha habido 
             'excepciones. 
