@@ -25,7 +25,7 @@ Public Class Acceso_Webservice
         End Using
 
         ' "0" from the service means the track has no customer, so both outputs are set to zero.
-        If Resultado = "0" Then
+        If Resultado = "0" OrElse Resultado = "" Then
             Instalacion = 0
             Codigo = 0
         Else
