@@ -97,7 +97,7 @@ Public Class Comunicacion
         End Try
 
 
-        GNinstalacion = Instalacion
+        If IsNumeric(Instalacion) Then GNinstalacion = Instalacion
 
     End Sub
 
@@ -443,7 +443,7 @@ ControlErrores:
             If Acceso_BD.ComprobarConexion() = True Then
 
 
-                GrabarAcceso(GNinstalacion, Codigo, Entrada)
+                GrabarAcceso(Mid(Codigo, 1, 3), Mid(Codigo, 4, 10), Entrada)
 
             Else
                 GuardarVariablesMovimientos(Now, GNinstalacion, Mid(Codigo, 4, 10), Mid(Codigo, 1, 3))
@@ -482,6 +482,11 @@ ControlErrores:
         ' 29/03/2010: Cargar los datos en el datagrid [habr\ que revisar]
         ' 10/11/2010: Se corriguen fallos. Se comprueba que la tarjeta esta registrada, 
         '             que el abonado esta registrado, y que su acceso esta dentro de una lista valida.
+        If Me.InvokeRequired Then
+            Me.BeginInvoke(New Action(Of String)(AddressOf BioNET_OnTrack), Track)
+            Return
+        End If
+
         Try
 
             Dim Instalacion_Abonado As String

@@ -83,9 +83,9 @@ Public Class Trabajos
         Dim f As Comunicacion = Arrancar()
         Try
             ' Card, grid message, door opens, member code whose entry is recorded (0: none), mail subject to the centre
-            ' (Nothing: no mail). A VIP's whole code goes as the member code (RegistrarEntradaVIP).
+            ' (Nothing: no mail).
             Dim casos = {
-                (Datos.Vip, "BIENVENIDO", True, 7999999L, CStr(Nothing)),
+                (Datos.Vip, "BIENVENIDO", True, 999999L, CStr(Nothing)),
                 (Datos.Socio, "BIENVENIDO", True, 102L, Nothing),
                 (Datos.RecibosDevueltos, "CONSULTE EN ADMINISTRACION", True, 105L, "Socio con recibos devueltos"),
                 (Datos.Bloqueado, "USUARIO BLOQUEADO", True, 106L, "Usuario Bloqueado"),
