@@ -126,7 +126,7 @@ Module Funciones
                 MessageBox.Show("Error Code" & response.StatusCode & " : Message - " & response.ReasonPhrase)
             End If
         End Using
-        If respuesta = "0" Then
+        If respuesta = "0" OrElse String.IsNullOrEmpty(respuesta) Then
             Instalacion = 0
             Codigo = 0
         Else
