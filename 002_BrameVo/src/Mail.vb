@@ -26,7 +26,9 @@ Module Mail
             End With
             smtp.Send(mail)
         Catch ex As Exception
-
+        Finally
+            mail.Dispose()
+            smtp.Dispose()
         End Try
     End Sub
 
