@@ -28,20 +28,25 @@ Public Class Movimientos
             Dim InstalacionAbonados(0 To arrayTam - 1) As Integer
 
             FileOpen(filenum, Path, OpenMode.Input)
-            While Not EOF(filenum)
+            Try
+                While Not EOF(filenum)
 
-                Input(filenum, Horas(cont))
+                    Input(filenum, Horas(cont))
 
-                Input(filenum, CodigoInstalacion(cont))
+                    Input(filenum, CodigoInstalacion(cont))
 
-                Input(filenum, Codigos(cont))
+                    Input(filenum, Codigos(cont))
 
-                Input(filenum, InstalacionAbonados(cont))
+                    Input(filenum, InstalacionAbonados(cont))
 
-                cont = cont + 1
-            End While
-
-            FileClose(filenum)
+                    cont = cont + 1
+                End While
+            Catch ex As Exception
+                Comunicacion.controlErrores(Err)
+                Exit Sub
+            Finally
+                FileClose(filenum)
+            End Try
             Dim dt As New DataTable
             Try
                 For f As Integer = 0 To arrayTam - 1
@@ -74,7 +79,9 @@ Public Class Movimientos
                 My.Computer.FileSystem.DeleteFile(Path)
             Catch ex As Exception
                 Comunicacion.controlErrores(Err)
+#If DEBUG Then
                 Stop
+#End If
             End Try
 
 
