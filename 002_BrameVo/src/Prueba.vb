@@ -74,7 +74,7 @@ Public Class Prueba
                 ' This drops the first 9 and last 2 characters, e.g. a 30-character line gives 19
                 ' characters from position 10.
                 mail = Mid(Linea, 10, Len(Linea) - 11)
-                While True
+                While sr.EndOfStream = False
                     Linea = sr.ReadLine
                     If Mid(Linea, 2, 12) = "codigo_socio" Then
                         login = Mid(Linea, 17, Len(Linea) - 18)
