@@ -221,8 +221,9 @@ Module Webservice
 
             ' Set the ContentLength property of the WebRequest.
             WebRequest.ContentLength = byteArray.Length
-            Dim newStream As System.IO.Stream = WebRequest.GetRequestStream()
-            newStream.Write(byteArray, 0, byteArray.Length)
+            Using newStream As System.IO.Stream = WebRequest.GetRequestStream()
+                newStream.Write(byteArray, 0, byteArray.Length)
+            End Using
             WebResponse = DirectCast(WebRequest.GetResponse(), HttpWebResponse)
 
             cookies.Add(WebResponse.Cookies)
