@@ -12,13 +12,16 @@ Public Module Cifrar
         key = Convert.FromBase64String(Base64Key)
         data = ASCIIEncoding.UTF8.GetBytes(Input)
 
-        Dim enc = New TripleDESCryptoServiceProvider()
-        enc.Key = key
-        enc.IV = IV
+        Using enc = New TripleDESCryptoServiceProvider()
+            enc.Key = key
+            enc.IV = IV
 
-        'Convert to base64string before it leaves the function so our data
-        'can easily be passed throughout the web as a string value
-        Encriptar = Convert.ToBase64String(enc.CreateEncryptor().TransformFinalBlock(data, 0, data.Length))
+            'Convert to base64string before it leaves the function so our data
+            'can easily be passed throughout the web as a string value
+            Using encryptor = enc.CreateEncryptor()
+                Encriptar = Convert.ToBase64String(encryptor.TransformFinalBlock(data, 0, data.Length))
+            End Using
+        End Using
 
         Return Encriptar
     End Function
@@ -32,11 +35,14 @@ Public Module Cifrar
 
         data = Convert.FromBase64String(Input)
 
-        Dim dec = New TripleDESCryptoServiceProvider()
-        dec.Key = key
-        dec.IV = IV
+        Using dec = New TripleDESCryptoServiceProvider()
+            dec.Key = key
+            dec.IV = IV
 
-        Desencriptar = Encoding.UTF8.GetString(dec.CreateDecryptor().TransformFinalBlock(data, 0, data.Length))
+            Using decryptor = dec.CreateDecryptor()
+                Desencriptar = Encoding.UTF8.GetString(decryptor.TransformFinalBlock(data, 0, data.Length))
+            End Using
+        End Using
 
         Return Desencriptar
     End Function
