@@ -36,8 +36,9 @@ Public Class FaceId
     Private Sub GrabarFaceId(Codigo As Long)
         Dim Datos As String, Cadena() As String, sn As String, name As String, status As String, bemail As String, bcell As String, Admin As String, pin2 As String
         Dim sepFaceID() As String, i As Byte, DataSn As String, Photo As String
-        Datos = DescargarFaceId(2)
-        Cadena = Datos.Split(" ")
+        Datos = DescargarFaceId(Codigo)
+        Cadena = DividirCampos(Datos)
+        If Cadena.Length < 12 Then Exit Sub
 
         sn = Cadena(3)
         name = Cadena(4)
@@ -79,6 +80,21 @@ Public Class FaceId
         End If
     End Sub
 
+
+    Private Function DividirCampos(Datos As String) As String()
+        Dim Campos As New System.Collections.Generic.List(Of String), Actual As New System.Text.StringBuilder, EnComillas As Boolean = False
+        For Each c As Char In Datos
+            If c = ControlChars.Quote Then EnComillas = Not EnComillas
+            If c = " "c AndAlso Not EnComillas Then
+                Campos.Add(Actual.ToString())
+                Actual.Clear()
+            Else
+                Actual.Append(c)
+            End If
+        Next
+        Campos.Add(Actual.ToString())
+        Return Campos.ToArray()
+    End Function
 
     Private Sub ComunicacionFaceId()
 
