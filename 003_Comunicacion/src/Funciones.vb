@@ -120,7 +120,7 @@ Module Funciones
                 Mail.EnvioMail("controlaccesos@gestion.example", "Instalacion: " & My.Settings.CodInstalacion & "Error: " & String.Format("api/ControlAccesos/ObtenerCliente/{0}", Track), result.StatusCode & " : Message - " & result.ReasonPhrase & " Servidor: " & BaseAddress)
             End If
         End Using
-        If response = "0" Then
+        If response = "0" OrElse String.IsNullOrEmpty(response) Then
             Instalacion = 0
             Codigo = 0
         Else
@@ -130,7 +130,7 @@ Module Funciones
     End Sub
 
     Function CompruebaAccesoMinusvalidos(Instalacion As Integer, Codigo As Long) As Boolean
-        Dim response As String = ""
+        Dim response As String = "0"
         Using client As New HttpClient
             client.BaseAddress = New Uri(BaseAddress)
             client.DefaultRequestHeaders.UserAgent.ParseAdd(Cifrar.Encriptar(My.Settings.PassWS).Replace("=", ""))
@@ -188,7 +188,7 @@ Module Funciones
         Return response
     End Function
     Function accesoSinHuella(Codigo As Long, Instalacion As Integer) As Boolean
-        Dim response As String = ""
+        Dim response As String = "0"
 
         Using client As New HttpClient
             client.BaseAddress = New Uri(BaseAddress)
@@ -210,7 +210,7 @@ Module Funciones
 
     End Function
     Function ComprobarAccesoSimuladoBD(Codigo As Integer, Instalacion As Long) As Boolean
-        Dim response As String = ""
+        Dim response As String = "0"
         Using client As New HttpClient
             client.BaseAddress = New Uri(BaseAddress)
             client.DefaultRequestHeaders.UserAgent.ParseAdd(Cifrar.Encriptar(My.Settings.PassWS).Replace("=", ""))
@@ -251,7 +251,7 @@ Module Funciones
 
     Function VerificaEntrada(CodInstalacion As Integer, Codigo As Long, Numticket As String) As Boolean
 
-        Dim response As String = ""
+        Dim response As String = "0"
 
         Using client As New HttpClient
             client.BaseAddress = New Uri(BaseAddress)
@@ -274,7 +274,7 @@ Module Funciones
 
     Function VerificaCurso(CodInstalacion As Integer, Codigo As Long, Codcurso As String) As Boolean
 
-        Dim response As String = ""
+        Dim response As String = "0"
 
         Using client As New HttpClient
             client.BaseAddress = New Uri(BaseAddress)
