@@ -43,6 +43,9 @@ Module Mail
             smtp.Send(Correo)
 
         Catch ex As Exception
+        Finally
+            Correo.Dispose()
+            smtp.Dispose()
         End Try
     End Sub
 End Module
