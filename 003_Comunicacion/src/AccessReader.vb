@@ -124,6 +124,11 @@ Public Class AccessReader
     End Sub
 
     Public Sub Biomax2_OnTrack(Track As String) Handles BioMax2.OnTrack
+        If Inicio.Formulario.InvokeRequired Then
+            Inicio.Formulario.BeginInvoke(New Action(Of String)(AddressOf Biomax2_OnTrack), Track)
+            Return
+        End If
+
         If My.Settings.Tipo = "BANDA_MAGNETICA" Then
             Call LectorBanda(Track)
         Else
