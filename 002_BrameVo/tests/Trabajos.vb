@@ -61,6 +61,18 @@ Public Class Trabajos
         Finally
             f.Close()
         End Try
+        ' An ini without [Impresoras] Instalacion still sets the controller up.
+        Dim ini As String = IO.Path.Combine(Application.StartupPath, "GeSport.ini")
+        Dim texto As String = IO.File.ReadAllText(ini)
+        IO.File.WriteAllText(ini, texto.Replace("Instalacion=7", ""))
+        desde = S.Salida().Count
+        f = Arrancar()
+        Try
+            Assert.True(Servidores.Esperar(Function() Lineas(desde, "SETUP 0").Count = 1))
+        Finally
+            f.Close()
+            IO.File.WriteAllText(ini, texto)
+        End Try
     End Sub
 
     <Fact>

@@ -115,6 +115,13 @@ Public Class LectoresTests
 
     <Fact>
     Public Sub A6_HuellaCoincidenteAbreYGraba()
+        ' the server failing on the no-fingerprint check (its table is gone) lets no one in without a finger
+        E.Consulta("ALTER TABLE ACCESO_SIN_HUELLA RENAME TO SIN_HUELLA")
+        Try
+            Leer(Ent, "TRACK 0001000101", "COLOQUE DEDO")
+        Finally
+            E.Consulta("ALTER TABLE SIN_HUELLA RENAME TO ACCESO_SIN_HUELLA")
+        End Try
         Dim m = Leer(Ent, "TRACK 0001000101", "COLOQUE DEDO")
         Assert.True(E.Esperar(m, Ent & " FP FIM16"))
         m = Leer(Ent, "FP FIM16 00000000;00000000" & Plantilla(2), "BIENVENIDO")
