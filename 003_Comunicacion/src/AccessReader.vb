@@ -115,6 +115,8 @@ Public Class AccessReader
 
     Public Sub Close()
         Try
+            Me.BioMax2.ClosePort()
+            Me.timerDisplay.Dispose()
             Me.Finalize()
         Catch ex As Exception
             If My.Settings.EnvioMailError = 1 Then
@@ -466,6 +468,7 @@ Public Class AccessReader
             Case "FIM15"
                 Select Case Data
                     Case "00000000;00000001"
+                        Me.ErroresLectura = 0
                         Abrir()
                         Mensaje = MensajesLector.MensajeOK
                         EscribirDisplay(Mensaje, 1)
@@ -478,6 +481,7 @@ Public Class AccessReader
                         Call EscribirDisplay(Mensaje, 1)
                     Case Else
                         If Funciones.ComprobarAccesoSimuladoBD(Codigo, Instalacion) Then
+                            Me.ErroresLectura = 0
                             Abrir()
                             Mensaje = MensajesLector.MensajeOK
                             EscribirDisplay(Mensaje, 1)
@@ -632,7 +636,7 @@ Public Class AccessReader
             Case "CURSO:"
                 Dim cod_inst As Integer = QR.Substring(6, 3)
                 Dim cod_curso As String = QR.Substring(9, 21)
-                Dim num_curso As Long = QR.Substring(28, 34)
+                Dim num_curso As Long = QR.Substring(30, 32)
                 Dim fecha_act As Date = QR.Substring(62, 2) & "/" & QR.Substring(64, 2) & "/" & QR.Substring(66, 4)
                 Dim fecha_exp As Date = QR.Substring(70, 2) & "/" & QR.Substring(72, 2) & "/" & QR.Substring(74, 4)
                 If Funciones.VerificaCurso(cod_inst, num_curso, cod_curso) Then Abrir()

@@ -147,7 +147,9 @@ Public Class LectoresTests
     <Fact>
     Public Sub A8_QrCursoYEntrada()
         Dim curso = "CURSO:007NATACION01" & Space(11) & "110".PadLeft(32, "0"c) & "01012026" & "01122026"
+        E.Consulta("INSERT INTO MOVTOSCURSOS VALUES (7, 'NATACIONINFANTIL2026A', 110, NULL)")   ' a course code of all 21 characters
         For Each c In {(curso, True),
+                       (curso.Replace("NATACION01" & Space(11), "NATACIONINFANTIL2026A"), True),
                        ("ENTRA:0072026000111000111", True),
                        ("ENTRA:0072026000999000111", False),
                        (curso.Replace("NATACION01", "NATACION02"), False),
@@ -249,6 +251,11 @@ Public Class LectoresTests
             SinRele(Leer(Ent, d, "LECTURA INCORRECTA"), Ent)
         Next
         Assert.Contains(Ent & " RELAY 0 1", E.Desde(Leer(Ent, "FP FIM15 00000000;00000001", "BIENVENIDO")))
+        ' more than five read errors let the next unmatched finger in; a success starts the count again
+        For i = 1 To 5
+            Leer(Ent, "FP FIM15 00000000;00000007", "LECTURA INCORRECTA")
+        Next
+        SinRele(Leer(Ent, "FP FIM15 00000000;00000003", "LECTURA INCORRECTA"), Ent)
         ' 107 has no fingerprint recorded: the grid says so and no finger is asked for
         Dim m = E.Enviar(Ent, "TRACK 0001000107")
         Assert.True(E.EsperarFila("107|HUELLA SIN GRABAR|1|7"))
@@ -276,8 +283,10 @@ Public Class LectoresTests
     Public Sub Z_SalirCierraLaVentanaYLosLectores()
         Dim enlaces = 0
         AddHandler E.Lector("EntradaMinusvalidos").BioMax2.AnsTestNodeLink, Sub() Interlocked.Increment(enlaces)
+        Dim m = E.Lineas()
         E.Clic("cmdSalir")
         Assert.Null(E.Lector("EntradaMinusvalidos"))
+        Assert.True(E.Esperar(m, Minus & " CLOSE"))
         Thread.Sleep(1500)
         Dim antes = Volatile.Read(enlaces)
         Thread.Sleep(2000)
