@@ -689,16 +689,16 @@ Public Class ComunicacionBiomax
     End Sub
 
     Private Sub cmd_Lectores_Click(sender As Object, e As EventArgs) Handles cmd_Lectores.Click
-        Entrada1.EscribirDisplay("ENTRADA1", 5)
-        Entrada2.EscribirDisplay("ENTRADA2", 5)
-        Entrada3.EscribirDisplay("ENTRADA3", 5)
-        Entrada4.EscribirDisplay("ENTRADA4", 5)
-        Salida1.EscribirDisplay("SALIDA1", 5)
-        Salida2.EscribirDisplay("SALIDA2", 5)
-        Salida3.EscribirDisplay("SALIDA3", 5)
-        Salida4.EscribirDisplay("SALIDA4", 5)
-        EntradaMinusvalidos.EscribirDisplay("ENTRADA MINUSVALIDOS", 5)
-        SalidaMinusvalidos.EscribirDisplay("SALIDA MINUSVALIDOS", 5)
+        Entrada1?.EscribirDisplay("ENTRADA1", 5)
+        Entrada2?.EscribirDisplay("ENTRADA2", 5)
+        Entrada3?.EscribirDisplay("ENTRADA3", 5)
+        Entrada4?.EscribirDisplay("ENTRADA4", 5)
+        Salida1?.EscribirDisplay("SALIDA1", 5)
+        Salida2?.EscribirDisplay("SALIDA2", 5)
+        Salida3?.EscribirDisplay("SALIDA3", 5)
+        Salida4?.EscribirDisplay("SALIDA4", 5)
+        EntradaMinusvalidos?.EscribirDisplay("ENTRADA MINUSVALIDOS", 5)
+        SalidaMinusvalidos?.EscribirDisplay("SALIDA MINUSVALIDOS", 5)
     End Sub
 
     Private Sub cmdAbrirEntradaMinusvalidos_Click(sender As Object, e As EventArgs) Handles cmdAbrirEntradaMinusvalidos.Click

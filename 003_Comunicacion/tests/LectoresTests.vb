@@ -169,11 +169,10 @@ Public Class LectoresTests
         E.Clic("cmd_prueba")   ' Entrada1 reads 5099000000000001 (hex 121D8373B5B001, no such card)
         Assert.True(E.EsperarFila("0|TARJETA INCORRECTA 121D8373B5B001|1|0"))
         Dim n = E.Lineas()
-        Try
-            E.Clic("cmd_Lectores")   ' writes on each of the ten readers: throws at the first empty slot (Entrada2)
-        Catch ex As Exception
-        End Try
-        Assert.True(E.Esperar(n, Ent & " DISPLAY ENTRADA1"))
+        E.Clic("cmd_Lectores")   ' writes on each reader there is; the empty slots (Entrada2 ...) are passed over
+        For Each d In {Ent & " DISPLAY ENTRADA1", Sal & " DISPLAY SALIDA1", Minus & " DISPLAY ENTRADA MINUSVALIDOS"}
+            Assert.True(E.Esperar(n, d), d)
+        Next
     End Sub
 
     <Fact>
