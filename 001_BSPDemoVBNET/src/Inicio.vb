@@ -127,6 +127,7 @@ Public Class Inicio
                 MsgBox("Error en la grabación en la base de datos", MsgBoxStyle.OkCancel)
             End If
         Catch ex As Exception
+            MsgBox("Error en la grabación en la base de datos", MsgBoxStyle.OkCancel)
         End Try
 
     End Sub
@@ -181,6 +182,7 @@ Public Class Inicio
         Dim codigo As Long
 
         If Not Long.TryParse(txt_Codigo.Text, codigo) Then Exit Sub
+        If Not IsNumeric(Mid(cboInstalacion.Text, 1, 3)) Then Exit Sub
 
         strSQL = "SELECT NOMBRE || ' ' || APELLIDOS FROM ABONADOS WHERE CODINSTALACION = " & CInt(Mid(cboInstalacion.Text, 1, 3)) & " AND CODIGO = " & codigo
         resp = WebService.DevolverString(strSQL, Password)

@@ -98,6 +98,11 @@ Public Class FormTests
             Assert.Equal("", f.txt_Nombre.Text)
             Assert.False(f.cmd_Grabar.Enabled)
         Next
+        ' No installation picked yet: nothing is looked up
+        f.cboInstalacion.SelectedIndex = -1
+        f.txt_Codigo.Text = "102"
+        GetType(Control).GetMethod("OnLeave", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.txt_Codigo, {EventArgs.Empty})
+        Assert.Equal("", f.txt_Nombre.Text)
         TeclearCodigo(f, "102")
         Assert.Equal("SOCIO102 CORRECTO", f.txt_Nombre.Text)
         Assert.True(f.cmd_Grabar.Enabled)
@@ -128,6 +133,15 @@ Public Class FormTests
         Assert.Equal("Grabación correcta", Grabar(f))
         Assert.Equal("Enroll Function Success!", f.labStatus.Text)
         Assert.False(f.cmd_Grabar.Enabled)
+        f.Close()
+
+        ' The SOAP service does not answer: the user is told it was not saved
+        f = Abrir()
+        TeclearCodigo(f, "107")
+        Dim campo = GetType(Inicio).GetField("WebService", BindingFlags.NonPublic Or BindingFlags.Instance)
+        campo.SetValue(f, New WebServiceEnvioUnico.WebService1SoapClient(CType(campo.GetValue(f), WebServiceEnvioUnico.WebService1SoapClient).Endpoint.Binding,
+                                                                        New ServiceModel.EndpointAddress("http://127.0.0.1:1/WebService1.asmx")))
+        Assert.Equal("Error en la grabación en la base de datos", Grabar(f))
         f.Close()
         Environment.SetEnvironmentVariable(Finger, Nothing)
         Assert.Equal(hex(bytes.Take(400)), plantilla(1))
