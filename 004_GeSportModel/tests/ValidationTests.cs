@@ -34,6 +34,10 @@ namespace GeSportModel.Tests
                 Assert.True(validator.Validate(dto).IsValid, dni);
             }
 
+            // a cash withdrawal takes the same documents
+            var retirada = new RetiradasefectivoDTO { DNI = "B12345674", NOMBRE = "CLUB", CONCEPTO = "CAMBIO", IMPORTE = 50 };
+            Assert.True(new AutoValidator<RetiradasefectivoDTO>().Validate(retirada).IsValid);
+
             dto.DNI = "12345678A";
             dto.PASSWORD = "1234567";
             Assert.Equal(new[] { "Contraseña debe tener entre 8 y 28 caracteres.", " 12345678A no es un NIF, CIF o NIE válido." },

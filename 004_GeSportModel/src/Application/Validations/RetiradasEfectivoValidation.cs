@@ -12,7 +12,7 @@ namespace GeSportModel.Application.Validations
             LocalizeMembers(ValidationResources.DisplayName.ResourceManager);
             LocalizeMessages(ValidationResources.Messages.ResourceManager);
 
-            Tagging.Always(IsValid(p => DocumentosIdentidadValidator.validarNIF(p.DNI) || 
+            Tagging.Always(IsValid(p => DocumentosIdentidadValidator.valida_NIFCIFNIE(p.DNI) || 
                                          DocumentosExtranjerosValidator.IsValidContribPT(p.DNI)).Message("DNI" + ValidationResources.Messages.EsNIFCIFNIE, p => p.DNI));
 
             Tagging.Always(IsValid(p=> Validar(p.CONCEPTO)).Message("CONCEPTO" + ValidationResources.Messages.IsRequired, p => p.CONCEPTO));
