@@ -62,8 +62,13 @@ namespace GeSportModel.Tests
                 var clave = c.Request.HttpMethod + " " + (ruta.Length > 2 ? ruta[2] : "");
                 if (clave == "GET lista")
                     respuesta = JsonConvert.SerializeObject(Enumerable.Range(int.Parse(ruta[3]), int.Parse(ruta[4]) - int.Parse(ruta[3]) + 1).Select(i => new Socio { ID = i, NOMBRE = "SOCIO " + i }));
-                else if (clave == "GET roto")
+                else if (clave.EndsWith(" roto"))
                     respuesta = "sin json";
+                else if (clave == "GET error")
+                {
+                    c.Response.StatusCode = 500;
+                    respuesta = "{\"Message\":\"Error\"}";
+                }
                 else if (clave == "POST lista")
                     c.Response.StatusCode = 405;
                 else if (clave.StartsWith("GET "))
@@ -117,6 +122,10 @@ namespace GeSportModel.Tests
             // Una respuesta que no es JSON queda en el log de QuabeRia
             var roto = cliente.Get("api/socios/roto");
             Assert.Null(roto.Objeto);
+            Assert.False(roto.IsValid);
+            Assert.False(cliente.GetList("api/socios/roto").IsValid);
+            Assert.False(cliente.Post("api/socios/roto", new Socio()).IsValid);
+            Assert.False(cliente.Get("api/socios/error").IsValid);   // an error status with a JSON body
             var log = File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "QuabeRia.log"));
             Assert.Contains("Error en GetAsync (HttpCliente), *URL: " + api.Url + "api/socios/roto", log);
         }

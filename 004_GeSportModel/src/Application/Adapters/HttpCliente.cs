@@ -145,12 +145,14 @@ namespace GeSportModel.Application.Adapters
             try
             {
                 response = client.GetAsync(url).Result;
+                result.IsValid = response.IsSuccessStatusCode;
                 result.Objeto = JsonConvert.DeserializeObject<TDTO>(response.Content.ReadAsStringAsync().Result);
 
                 return result;
             }
             catch (Exception ex)
             {
+                result.IsValid = false;
                 result.Mensaje = response.Content != null ? response.Content.ToString() : null;
                 Logger.GrabarLog("Error en GetAsync (HttpCliente), *URL: " + url.ToString() + ", *MSG: " + ex.Message.ToString() + 
                                  ", *StackTrace: " + ex.StackTrace.ToString(), false);
@@ -172,6 +174,7 @@ namespace GeSportModel.Application.Adapters
                 }
                 catch (Exception ex)
                 {
+                    result.IsValid = false;
                     result.Mensaje = response.Content.ToString();
                     Logger.GrabarLog("Error en GetAsync (HttpCliente), *URL: " + url.ToString() + ", *MSG: " + ex.Message.ToString() +
                                      ", *StackTrace: " + ex.StackTrace.ToString(), false);
@@ -200,6 +203,7 @@ namespace GeSportModel.Application.Adapters
                 }
                 catch (Exception ex)
                 {
+                    result.IsValid = false;
                     result.Mensaje = response.Content.ToString();
                     Logger.GrabarLog("Error en GetAsync (HttpCliente), *URL: " + url.ToString() + ", *MSG: " + ex.Message.ToString() +
                                      ", *StackTrace: " + ex.StackTrace.ToString(), false);
@@ -227,6 +231,7 @@ namespace GeSportModel.Application.Adapters
                 }
                 catch (Exception ex)
                 {
+                    result.IsValid = false;
                     result.Mensaje = response.Content.ToString();
                     Logger.GrabarLog("Error en GetAsync (HttpCliente), *URL: " + url.ToString() + ", *MSG: " + ex.Message.ToString() +
                                      ", *StackTrace: " + ex.StackTrace.ToString(), false);
@@ -253,6 +258,7 @@ namespace GeSportModel.Application.Adapters
                 }
                 catch (Exception ex)
                 {
+                    result.IsValid = false;
                     result.Mensaje = response.Content.ToString();
                     Logger.GrabarLog("Error en GetAsync (HttpCliente), *URL: " + url.ToString() + ", *MSG: " + ex.Message.ToString() +
                                      ", *StackTrace: " + ex.StackTrace.ToString(), false);
@@ -283,6 +289,7 @@ namespace GeSportModel.Application.Adapters
                 }
                 catch (Exception ex)
                 {
+                    result.IsValid = false;
                     Logger.GrabarLog("Error en GetAsync (HttpCliente), *URL: " + url.ToString() + ", *MSG: " + ex.Message.ToString() +
                                      ", *StackTrace: " + ex.StackTrace.ToString(), false);
                 }
@@ -313,6 +320,7 @@ namespace GeSportModel.Application.Adapters
                 }
                 catch (Exception ex)
                 {
+                    result.IsValid = false;
                     result.Mensaje = response.Content.ToString();
                     Logger.GrabarLog("Error en GetAsync (HttpCliente), *URL: " + url.ToString() + ", *MSG: " + ex.Message.ToString() +
                                      ", *StackTrace: " + ex.StackTrace.ToString(), false);
@@ -347,6 +355,7 @@ namespace GeSportModel.Application.Adapters
                     }
                     catch (Exception ex)
                     {
+                        result.IsValid = false;
                         result.Mensaje = response.Content.ToString();
                         Logger.GrabarLog("Error en GetAsync (HttpCliente), *URL: " + url.ToString() + ", *MSG: " + ex.Message.ToString() +
                                          ", *StackTrace: " + ex.StackTrace.ToString(), false);
@@ -379,6 +388,7 @@ namespace GeSportModel.Application.Adapters
                 }
                 catch (Exception ex)
                 {
+                    result.IsValid = false;
                     result.Mensaje = response.Content.ToString();
                     Logger.GrabarLog("Error en GetAsync (HttpCliente), *URL: " + url.ToString() + ", *MSG: " + ex.Message.ToString() +
                                      ", *StackTrace: " + ex.StackTrace.ToString(), false);
@@ -419,6 +429,7 @@ namespace GeSportModel.Application.Adapters
                 }
                 catch (Exception ex)
                 {
+                    result.IsValid = false;
                    
                     result.Mensaje = response.Content.ToString();
                     Logger.GrabarLog("Error en GetAsync (HttpCliente), *URL: " + url.ToString() + ", *MSG: " + ex.Message.ToString() +
@@ -457,6 +468,7 @@ namespace GeSportModel.Application.Adapters
                 }
                 catch (Exception ex)
                 {
+                    result.IsValid = false;
 
                     result.Mensaje = response.Content.ToString();
                     Logger.GrabarLog("Error en GetAsync (HttpCliente), *URL: " + url.ToString() + ", *MSG: " + ex.Message.ToString() +
@@ -497,6 +509,7 @@ namespace GeSportModel.Application.Adapters
                 }
                 catch (Exception ex)
                 {
+                    result.IsValid = false;
                     result.Mensaje = response.Content.ToString();
                     Logger.GrabarLog("Error en GetAsync (HttpCliente), *URL: " + url.ToString() + ", *MSG: " + ex.Message.ToString() +
                                      ", *StackTrace: " + ex.StackTrace.ToString(), false);
